@@ -821,3 +821,32 @@ Public Class N4KounyuDataSet
         End Property
     End Class
 End Class
+
+Namespace N4KounyuDataSetTableAdapters
+
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class kounyuTableAdapter
+        Inherits Global.N4_Data.SqliteTableAdapter
+
+        Public Sub New()
+            MyBase.New("kounyu", "ID")
+        End Sub
+
+        Protected Overrides ReadOnly Property ConnectionString As String
+            Get
+                Return Global.N4_Data.My.MySettings.Default.N4KounyuConnectionString
+            End Get
+        End Property
+
+        Public Overridable Function Fill(ByVal dataTable As N4KounyuDataSet.kounyuDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+
+        Public Overridable Function Update(ByVal dataTable As N4KounyuDataSet.kounyuDataTable) As Integer
+            Return Me.UpdateTable(dataTable)
+        End Function
+    End Class
+End Namespace

@@ -54,7 +54,7 @@ Partial Class N4Analy
         Dim DataGridViewCellStyle31 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
         Me.Numbers4BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Numbers4DataSet = New N4_Analy.numbers4DataSet()
+        Me.Numbers4DataSet = New N4_Data.numbers4DataSet()
         Me.TextBox20 = New System.Windows.Forms.TextBox()
         Me.TextBox21 = New System.Windows.Forms.TextBox()
         Me.tbx_sttimes = New System.Windows.Forms.TextBox()
@@ -109,7 +109,7 @@ Partial Class N4Analy
         Me.DataGridView8 = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Numbers4TableAdapter = New N4_Analy.numbers4DataSetTableAdapters.numbers4TableAdapter()
+        Me.Numbers4TableAdapter = New N4_Data.numbers4DataSetTableAdapters.numbers4TableAdapter()
         Me.DataGridView9 = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -1123,9 +1123,9 @@ Partial Class N4Analy
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
-    Friend WithEvents Numbers4DataSet As N4_Analy.numbers4DataSet
+    Friend WithEvents Numbers4DataSet As N4_Data.numbers4DataSet
     Friend WithEvents Numbers4BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Numbers4TableAdapter As N4_Analy.numbers4DataSetTableAdapters.numbers4TableAdapter
+    Friend WithEvents Numbers4TableAdapter As N4_Data.numbers4DataSetTableAdapters.numbers4TableAdapter
     Friend WithEvents tbx_sttimes As System.Windows.Forms.TextBox
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
     Friend WithEvents tbx_kikan As System.Windows.Forms.TextBox
