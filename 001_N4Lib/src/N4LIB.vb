@@ -2,7 +2,7 @@ Public Class N4LIB
     Public Order_Number(23) As String, Order_CNT As Integer
 
     '数字を小さい順に並び替える
-    Public Function Sort_Num(ByVal num As String) As String
+    Public Shared Function Sort_Num(ByVal num As String) As String
         Dim i, j, k, t(3) As Integer
         If num = "" Then
             Sort_Num = ""
@@ -25,7 +25,7 @@ Public Class N4LIB
     End Function
 
     '同じ数字の個数を計算する(文字列numberの）
-    Public Function Dou_Num(ByVal num As String) As Integer
+    Public Shared Function Dou_Num(ByVal num As String) As Integer
         Dim i, j, k, t(3) As Integer
         Dim o_num As String
         '並び替える
@@ -53,7 +53,7 @@ Public Class N4LIB
     End Function
 
     '２つの文字数の指定された数字の一致する数字数をカウント
-    Public Function Dou_2numbers(ByVal prestring As String, ByVal numbers As String) As Integer
+    Public Shared Function Dou_2numbers(ByVal prestring As String, ByVal numbers As String) As Integer
         Dim i, j, c(9), t, cnt, k As Integer
         Dim p_num, num As String
         '数字を並べ替え、一致対象の数字を配列で出す
@@ -126,7 +126,7 @@ Public Class N4LIB
     End Function
 
     '同じ位置の数字が対である場合の数を返す。
-    Public Function SameRank_Numbers(ByVal st1 As String, ByVal st2 As String) As Byte
+    Public Shared Function SameRank_Numbers(ByVal st1 As String, ByVal st2 As String) As Byte
         Dim s As Short, i As Short
         For i = 1 To 4
             If Mid(st1, i, 1) = Mid(st2, i, 1) Then s = s + 1

@@ -12,9 +12,9 @@ Partial Class N4Main
     Friend WithEvents 自動ダウンロードToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RadioButton24 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton23 As System.Windows.Forms.RadioButton
-    Friend WithEvents N4KounyuDataSet As FENVEVO.N4KounyuDataSet
+    Friend WithEvents N4KounyuDataSet As N4_Data.N4KounyuDataSet
     Friend WithEvents KounyuBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents KounyuTableAdapter As FENVEVO.N4KounyuDataSetTableAdapters.kounyuTableAdapter
+    Friend WithEvents KounyuTableAdapter As N4_Data.N4KounyuDataSetTableAdapters.kounyuTableAdapter
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
     Friend WithEvents Column24 As System.Windows.Forms.DataGridViewTextBoxColumn

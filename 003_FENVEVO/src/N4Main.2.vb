@@ -23,12 +23,11 @@ Partial Public Class N4Main
 
             Case 0 To 14            '試用期間の残りがある場合
                 flagProbation = True
-                ' With LisenceDays 3, RemainDays is 14 - 3 = 11, while TestLaunch receives the raw
-                ' 3.
+                ' With LisenceDays 3, RemainDays is 14 - 3 = 11, the days left that TestLaunch shows.
                 RemainDays = 14 - LisenceDays
                 tsmRegistLisence.Enabled = True
                 tsmLisenceTransfer.Enabled = False               '移行メニュー無効
-                TestLaunch.RemainDays = LisenceDays
+                TestLaunch.RemainDays = RemainDays
                 TestLaunch.rbTest = True
                 TestLaunch.ShowDialog()
                 If TestLaunch.DialogResult = Windows.Forms.DialogResult.OK Then      '幼児期の問い合わせフォーム起動

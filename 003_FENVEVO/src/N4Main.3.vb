@@ -13,7 +13,7 @@ Partial Public Class N4Main
     Private Pre_Rank() As Short
     Private PrePre_Rank() As Short
 
-    Friend WithEvents Numbers4DataSet As FENVEVO.numbers4DataSet
+    Friend WithEvents Numbers4DataSet As N4_Data.numbers4DataSet
     Friend WithEvents dgvForecast As System.Windows.Forms.DataGridView
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents tstbxSearchStep As System.Windows.Forms.ToolStripTextBox
@@ -223,7 +223,7 @@ Partial Public Class N4Main
 
         '最終フラグが立ってから１０個前まで
         '直近３０個目が立ってから２９個目までのサムの確認
-        Dim Row As FENVEVO.numbers4DataSet.numbers4Row
+        Dim Row As N4_Data.numbers4DataSet.numbers4Row
         Dim i As Short
         Dim BuffP(9) As Short
         Dim v As Double
@@ -255,7 +255,7 @@ Partial Public Class N4Main
 
     Private Sub Draw_Dgv_Frq()
 
-        Dim Row As FENVEVO.numbers4DataSet.numbers4Row
+        Dim Row As N4_Data.numbers4DataSet.numbers4Row
         Dim i, j, k As Short
         Dim nt() As Short
         Dim s(2) As Object
@@ -371,8 +371,8 @@ Partial Public Class N4Main
 
     Private Sub Draw_Dgv_Result()
 
-        Dim Row As FENVEVO.numbers4DataSet.numbers4Row
-        Dim Row2 As FENVEVO.numbers4DataSet.numbers4Row
+        Dim Row As N4_Data.numbers4DataSet.numbers4Row
+        Dim Row2 As N4_Data.numbers4DataSet.numbers4Row
         Dim s(9) As Object
         Dim ks As Short
         Dim kss As Short
@@ -488,7 +488,7 @@ Partial Public Class N4Main
     Private Sub DataGridView5_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgvResult.SelectionChanged
 
 
-        Dim Row As FENVEVO.numbers4DataSet.numbers4Row
+        Dim Row As N4_Data.numbers4DataSet.numbers4Row
         Dim ss As String
         Dim i As Short
         Dim number As Short
@@ -496,6 +496,8 @@ Partial Public Class N4Main
         Dim Pre_Search_Period As Short
 
         i = dgvResult.CurrentRow.Index
+        ' Mono selects a row added to the grid before it fills the row's cells.
+        If dgvResult(0, i).Value Is Nothing Then Exit Sub
 
         ss2 = ""
 

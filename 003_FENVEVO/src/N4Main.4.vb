@@ -256,6 +256,9 @@ Partial Public Class N4Main
 
         dgvAnaly.Sort(Column9, System.ComponentModel.ListSortDirection.Descending)
 
+        ' Mono adds a cell for each value set past a grid's columns and then fails on it, so the
+        ' list is cut before the grids below.
+        ReDim List(2)
         For kk = 0 To 9
             List(0) = Num_Greeth(kk)
             List(1) = Sum_Rank(kk)
@@ -282,6 +285,7 @@ Partial Public Class N4Main
         Next i
         dgvGroupPair.Sort(Column21, System.ComponentModel.ListSortDirection.Descending)
 
+        ReDim List(1)
         For i = 0 To 9
             For j = i To 9
                 If Group_Pear_Order(i, j) <> 0 Then
@@ -531,7 +535,7 @@ Partial Public Class N4Main
         Post_Process()
     End Sub
 
-    Private Sub マニュアル入力ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub マニュアル入力ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles マニュアル入力ToolStripMenuItem.Click
 
         Dim N4Input As New N4_Data.N4NewDT()
         N4Input.ShowDialog(Me)

@@ -39,7 +39,7 @@ Partial Public Class N4Main
             Me.btn_ktrans.Visible = False
             ' Text + 1 adds as a number, so an end of 100 looks up draw 101, the draw right after
             ' the analysed range.
-            Dim row As FENVEVO.numbers4DataSet.numbers4Row = Numbers4DataSet.numbers4.FindByTIMES(Me.tstbxSearchEnd.Text + 1)
+            Dim row As N4_Data.numbers4DataSet.numbers4Row = Numbers4DataSet.numbers4.FindByTIMES(Me.tstbxSearchEnd.Text + 1)
             Dim rank As Short = Get_NumRank_Sum(row.NUMBER)
             Me.ToolStripLabel5.Text = CStr(Me.tstbxSearchEnd.Text + 1) & " 回　当選番号 " & row.NUMBER & "(" & row.SUM & " : " & rank & ")"
         End If
@@ -140,6 +140,8 @@ Partial Public Class N4Main
 
     Private Sub dgvRankPair_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRankPair.SelectionChanged
         Dim index As Short = Me.dgvRankPair.CurrentRow.Index
+        ' Mono selects a row added to the grid before it fills the row's cells.
+        If Me.dgvRankPair.Item(0, index).Value Is Nothing Then Exit Sub
 
         '番号ランク一覧の選択を解除する
         Me.dgvRank.ClearSelection()

@@ -1,6 +1,18 @@
 Partial Class N4Main
     Inherits System.Windows.Forms.Form
 
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
@@ -89,6 +101,7 @@ Partial Class N4Main
         Me.ToolStripSplitButton2 = New System.Windows.Forms.ToolStripSplitButton
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.自動ダウンロードToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.マニュアル入力ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TSMIbuy_record = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
         Me.TSMIlatest_load = New System.Windows.Forms.ToolStripMenuItem
@@ -145,11 +158,11 @@ Partial Class N4Main
         Me.Label12 = New System.Windows.Forms.Label
         Me.CheckBox10 = New System.Windows.Forms.CheckBox
         Me.Numbers4BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Numbers4DataSet = New FENVEVO.numbers4DataSet
-        Me.Numbers4TableAdapter = New FENVEVO.numbers4DataSetTableAdapters.numbers4TableAdapter
-        Me.N4KounyuDataSet = New FENVEVO.N4KounyuDataSet
+        Me.Numbers4DataSet = New N4_Data.numbers4DataSet
+        Me.Numbers4TableAdapter = New N4_Data.numbers4DataSetTableAdapters.numbers4TableAdapter
+        Me.N4KounyuDataSet = New N4_Data.N4KounyuDataSet
         Me.KounyuBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.KounyuTableAdapter = New FENVEVO.N4KounyuDataSetTableAdapters.kounyuTableAdapter
+        Me.KounyuTableAdapter = New N4_Data.N4KounyuDataSetTableAdapters.kounyuTableAdapter
         Me.dgvResult = New System.Windows.Forms.DataGridView
         Me.times = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.number = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -558,7 +571,7 @@ Partial Class N4Main
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自動ダウンロードToolStripMenuItem})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自動ダウンロードToolStripMenuItem, Me.マニュアル入力ToolStripMenuItem})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(124, 22)
         Me.ToolStripMenuItem1.Text = "抽選結果"
@@ -568,6 +581,12 @@ Partial Class N4Main
         Me.自動ダウンロードToolStripMenuItem.Name = "自動ダウンロードToolStripMenuItem"
         Me.自動ダウンロードToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
         Me.自動ダウンロードToolStripMenuItem.Text = "ネット上から取得"
+        '
+        'マニュアル入力ToolStripMenuItem
+        '
+        Me.マニュアル入力ToolStripMenuItem.Name = "マニュアル入力ToolStripMenuItem"
+        Me.マニュアル入力ToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.マニュアル入力ToolStripMenuItem.Text = "マニュアル入力"
         '
         'TSMIbuy_record
         '
@@ -2561,4 +2580,59 @@ Partial Class N4Main
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Column26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView7 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Numbers4BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Numbers4TableAdapter As N4_Data.numbers4DataSetTableAdapters.numbers4TableAdapter
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton20 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton21 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton22 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TSMI_END As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMIbuy_record As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ToolStripSplitButton2 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ToolStripSplitButton3 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tbx_RSum As System.Windows.Forms.TextBox
+    Friend WithEvents tbx_Sum As System.Windows.Forms.TextBox
+    Friend WithEvents バージョン情報ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ヘルプToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 当選検索ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents マニュアル入力ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

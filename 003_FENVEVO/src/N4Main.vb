@@ -12,6 +12,16 @@ Partial Public Class N4Main
     Dim flagProbation As Boolean = True                         'True:試用バージョン　False:正規購入バージョン
 
     ''' <summary>
+    ''' ライセンス関連の値。N4Regist からも N4Main.X として読み書きされる。
+    ''' </summary>
+    Friend Shared NetBIOSName As String = ""
+    Friend Shared UserName As String = ""
+    Friend Shared UserEMail As String = ""
+    Friend Shared UserLisenceKey As String = ""
+    Friend Shared RemainDays As Integer
+    Friend Shared ServerFlag As Boolean
+
+    ''' <summary>
     ''' Ten labels, indices 0 to 9, matching the ten entries of Group_A, Group_B and the first
     ''' dimension of Weight.
     ''' </summary>

@@ -47,7 +47,7 @@ Public Class N4Regist
         '登録,Lisence管理,状態異常、その他　いくつかのエラー（返ってきたパスから判断するのでここでコードは不必要）がある
         'とりあえず、レスポンスをがOKならば問題なしで進める
 
-        Url = "http://lisence-server.example/cgi/Lisence/exelisence.cgi"	 '対象のURL
+        Url = My.Settings.LisenceServerUrl	 '対象のURL
 
         Timer1.Interval = 15000		'タイムアウトの設定
         Timer1.Enabled = True		'タイマーセット
@@ -123,7 +123,7 @@ Public Class N4Regist
         Dim c As Integer
 
         'レスポンス結果で判断する
-        Url = "http://lisence-server.example/cgi/Lisence/exelisence.cgi"	 '対象のURL
+        Url = My.Settings.LisenceServerUrl	 '対象のURL
 
         Timer1.Interval = 5000		'タイムアウトの設定
         Timer1.Enabled = True		'タイマーセット

@@ -1,0 +1,5 @@
+''' <summary>
+''' ライセンス移行の確認。OK か Cancel を返す。
+''' </summary>
+Public Class RegistTrasnfer
+End Class
