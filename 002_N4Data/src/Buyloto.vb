@@ -11,6 +11,8 @@ Public Class Buyloto
 
         Me.Numbers4TableAdapter.Fill(Me.Numbers4DataSet.numbers4)
         Me.KounyuTableAdapter.Fill(Me.N4KounyuDataSet.kounyu)
+        WriteOnChange(Me)
+        FollowAddNew(KounyuBindingSource)
 
         NumericUpDown2.Value = 1
         NumericUpDown2.Minimum = 1

@@ -8,6 +8,8 @@ Public Class N4NewDT
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
         ' Loads the whole table; ClearBeforeFill replaces any rows already held.
         Numbers4TableAdapter.Fill(Numbers4DataSet.numbers4)
+        WriteOnChange(Me)
+        FollowAddNew(Numbers4BindingSource)
         System.Windows.Forms.Cursor.Current = Cursors.Default
 
         ' Saving stays disabled until a record is added or deleted.

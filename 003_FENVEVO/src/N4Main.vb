@@ -119,6 +119,7 @@ Partial Public Class N4Main
     Public Sub New()
 
         InitializeComponent()
+        FollowAddNew(KounyuBindingSource)
 
         ' With Opaque False the form's background is still painted before its own painting.
         Me.SetStyle(ControlStyles.Opaque, False)

@@ -1,0 +1,32 @@
+''' <summary>
+''' Two places where Mono's data binding differs from .NET's, which the forms were written for.
+''' </summary>
+Public Module BindingUpdate
+    ''' <summary>
+    ''' .NET's CurrencyManager.EndCurrentEdit pulls every bound control's value into the current row;
+    ''' Mono's pulls none, so a value typed or set in code without leaving the control never reaches
+    ''' the row. The data entry forms have their bindings write on each change instead.
+    ''' </summary>
+    Public Sub WriteOnChange(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                ' A list box has no change event of SelectedItem to write on.
+                If TypeOf c Is ListBox Then AddHandler CType(c, ListBox).SelectedIndexChanged, Sub() b.WriteValue()
+            Next
+            WriteOnChange(c)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' .NET's BindingSource.AddNew makes the new row current; Mono's leaves the position where it was
+    ''' once the list holds a row.
+    ''' </summary>
+    Public Sub FollowAddNew(ByVal source As BindingSource)
+        AddHandler source.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                           If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso source.Position <> e.NewIndex Then
+                                               source.Position = e.NewIndex
+                                           End If
+                                       End Sub
+    End Sub
+End Module
