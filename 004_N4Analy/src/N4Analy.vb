@@ -483,6 +483,9 @@ Public Class N4Analy
         For i = 0 To 7
             rammv(i) = clm_name(i)
         Next
+        ' Mono adds a cell for each value set past the grid's columns and then fails on it, so the
+        ' row is cut to the grid's columns.
+        ReDim Preserve rammv(DataGridView6.ColumnCount - 1)
         DataGridView6.Rows.Add(rammv)
 
         For i = 0 To 9
