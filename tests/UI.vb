@@ -21,7 +21,7 @@ Public Module UI
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
+                                       If TypeOf f Is T AndAlso f.Visible AndAlso (f.Modal OrElse f.Owner IsNot Nothing) Then
                                            timer.Stop()
                                            count += 1
                                            answer(CType(f, T))

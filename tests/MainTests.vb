@@ -1,0 +1,197 @@
+Imports FENVEVO
+
+<Collection("forms")>
+Public Class MainTests
+    Implements IClassFixture(Of TestData), IClassFixture(Of LicenceRecord)
+
+    Public Sub New(ByVal data As TestData, ByVal record As LicenceRecord)
+        record.Reset()
+        ' The program starts in its own folder, where it finds FENVEVO.EXE.config.
+        ChDir(AppDomain.CurrentDomain.BaseDirectory)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the main window as a first start does: the trial dialog is answered with 試用を続ける.
+    ''' </summary>
+    Friend Shared Function StartMain(Optional ByRef trialText As String = Nothing) As N4Main
+        Dim text As String = Nothing
+        WhenShown(Of TestLaunch)(Sub(f)
+                                     text = f.lblMessage.Text
+                                     f.btnOther.PerformClick()
+                                 End Sub)
+        Dim main As New N4Main()
+        main.Show()
+        trialText = text
+        Return main
+    End Function
+
+    Private Shared Sub Search(ByVal main As N4Main, ByVal last As String)
+        main.tstbxSearchEnd.Text = last
+        PressKey(main.tstbxSearchEnd.Control, Keys.D0)
+        PressKey(main.tstbxSearchEnd.Control, Keys.Enter)
+    End Sub
+
+    <Fact>
+    Public Sub StartsInTrialWithTheFirstSearchDone()
+        Dim trial As String = Nothing
+        Using main As N4Main = StartMain(trial)
+            Assert.Contains("14 日", trial)
+            Assert.True(main.tsmRegistLisence.Enabled)
+            Assert.False(main.tsmLisenceTransfer.Enabled)
+            Assert.Equal("1100", main.tstbxSearchEnd.Text)
+            Assert.Equal(100, main.dgvResult.Rows.Count)
+            Assert.Equal(1100, CInt(main.dgvResult(0, 0).Value))
+            Assert.Equal(100, main.dgvAnaly.Rows.Count)
+            Assert.Equal(10, main.dgvRank.Rows.Count)
+            Assert.Equal(10, main.dgvRankFrq.Rows.Count)
+            Assert.Equal(50, main.dgvGroupPair.Rows.Count)
+            Assert.True(main.dgvRankPair.Rows.Count > 0)
+            Assert.Contains(main.gbPrimaryNum.Controls.Cast(Of Control)(), Function(r) r.BackColor = Color.LimeGreen)
+
+            Dim shown As String = Nothing
+            WhenShown(Of FENVEVO.Version)(Sub(f)
+                                              shown = f.lblLisence.Text
+                                              f.Close()
+                                          End Sub)
+            main.tsmVersionInfo.PerformClick()
+            Assert.Equal("試用版　残り 14 日", shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchTakesAnotherEndAndStepAndRefusesAWrongRange()
+        Using boxes As New MessageBoxes(), main As N4Main = StartMain()
+            Search(main, "1050")
+            Assert.StartsWith("1051 回　当選番号 ", main.ToolStripLabel5.Text)
+            Assert.Equal("951", main.ToolStripTextBox2.Text)
+            Assert.Equal(1050, CInt(main.dgvResult(0, 0).Value))
+            Assert.True(main.btn_touchack.Enabled)
+
+            main.tstbxSearchStep.Text = "30"
+            PressKey(main.tstbxSearchStep.Control, Keys.D0)
+            DialogKey(main, Keys.S)
+            Assert.Equal(30, main.dgvResult.Rows.Count)
+
+            main.tstbxSearchStep.Text = "2000"
+            main.ToolStripButton1.PerformClick()
+            Application.DoEvents()
+            Assert.Contains("指定された検索期間が正しくありません", boxes.Texts)
+            Assert.Equal(30, main.dgvResult.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SelectingAResultShowsItsDatePrizesAndHistory()
+        Using main As N4Main = StartMain()
+            main.dgvResult.CurrentCell = main.dgvResult(0, 2)
+            Dim row = main.Numbers4DataSet.numbers4.FindByTIMES(1098)
+            Assert.Equal(row._DATE.ToString("yyyy年 M月 d日"), main.tbxLotDate.Text)
+            Assert.Equal(row.MONEY_STRA.ToString("#,###,##0円"), main.TextBox12.Text)
+            Assert.Equal(row.NUM_SBOX.ToString("##0本"), main.TextBox17.Text)
+            Assert.StartsWith("ストレート当選" & vbTab & " 1回", main.TextBox8.Text)
+            Assert.Contains(" 1098", main.TextBox8.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ForecastFillsTheCandidatesWithinTheFiltersAndCanBeAborted()
+        Using main As N4Main = StartMain()
+            main.tbx_Sum.Text = "20"
+            main.RadioButton7.Checked = True
+            DialogKey(main, Keys.E)
+            Assert.Equal(5, main.dgvForecast.Rows.Count)
+            For Each row As DataGridViewRow In main.dgvForecast.Rows
+                Assert.True(CInt(row.Cells(6).Value) <= 20)
+                Assert.Equal(CInt(row.Cells(2).Value) + CInt(row.Cells(3).Value) + CInt(row.Cells(4).Value) + CInt(row.Cells(5).Value), CInt(row.Cells(6).Value))
+            Next
+
+            ' No digit sum is below 0, so nothing passes until the wait dialog is aborted.
+            main.tbx_Sum.Text = "-1"
+            Dim aborted = WhenShown(Of N4waitdialog)(Sub(f) f.btnAbort.PerformClick())
+            main.Button4.PerformClick()
+            Assert.Equal(1, aborted())
+            Assert.Equal(0, main.dgvForecast.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckMarksTheCandidatesAgainstTheNextDraw()
+        Using main As N4Main = StartMain()
+            Search(main, "1050")
+            DialogKey(main, Keys.E)
+            DialogKey(main, Keys.C)
+            Dim drawn As String = main.Numbers4DataSet.numbers4.FindByTIMES(1051).NUMBER
+            For Each row As DataGridViewRow In main.dgvForecast.Rows
+                Dim number As String = String.Concat(Enumerable.Range(2, 4).Select(Function(i) CStr(row.Cells(i).Value)))
+                Dim expected As String = If(number = drawn, "S", If(String.Concat(number.OrderBy(Function(c) c)) = String.Concat(drawn.OrderBy(Function(c) c)), "B", "×"))
+                Assert.Equal(expected, CStr(row.Cells(0).Value))
+                Dim left As List(Of Char) = drawn.ToList()
+                For i = 2 To 5
+                    Dim hit As Boolean = left.Remove(CStr(row.Cells(i).Value)(0))
+                    Assert.Equal(hit, row.Cells(i).Style.BackColor = Color.Red)
+                Next
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TransferSendsTheSelectedCandidatesToThePurchaseRecord()
+        Using main As N4Main = StartMain()
+            DialogKey(main, Keys.E)
+            main.dgvForecast.Rows(0).Selected = True
+            main.dgvForecast.Rows(1).Selected = True
+            main.dgvForecast.CurrentCell = main.dgvForecast(2, 1)
+            main.dgvForecast.GetType().GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main.dgvForecast, {New DataGridViewCellMouseEventArgs(2, 1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+            Assert.True(main.btn_ktrans.Enabled)
+            main.dgvForecast.Rows(0).Selected = True
+            main.btn_ktrans.PerformClick()
+            Assert.Equal("済", CStr(main.dgvForecast(1, 0).Value))
+
+            Dim listed As String() = Nothing
+            WhenShown(Of N4_Data.Buyloto)(Sub(f)
+                                              listed = f.N4KounyuDataSet.kounyu.Select(Function(r) r.購入回数 & ":" & r.NUM & ":" & r.購入パターン).ToArray()
+                                              f.btn_close.PerformClick()
+                                          End Sub)
+            main.TSMIbuy_record.PerformClick()
+            Dim expected = {0, 1}.Select(Function(i) "1101:" & String.Concat(Enumerable.Range(2, 4).Select(Function(c) CStr(main.dgvForecast(c, i).Value))) & ":セット")
+            Assert.Equal(expected.OrderBy(Function(s) s), listed.OrderBy(Function(s) s))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RankGridsColourTheMatchingCandidateDigits()
+        Using main As N4Main = StartMain()
+            DialogKey(main, Keys.E)
+            main.dgvRankFrq.CurrentCell = main.dgvRankFrq(0, 0)
+            Dim rank As Integer = "ABCDEFGHIJ".IndexOf(CStr(main.dgvRankFrq(0, 0).Value))
+            Dim digit As Integer = CInt(main.dgvRank(0, rank).Value)
+            For Each row As DataGridViewRow In main.dgvForecast.Rows
+                For i = 2 To 5
+                    Assert.Equal(CInt(row.Cells(i).Value) = digit, row.Cells(i).Style.ForeColor = Color.OrangeRed)
+                Next
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MenusOpenTheirScreensAndEscSavesTheSettingsAndCloses()
+        Using main As N4Main = StartMain()
+            Dim opened As New List(Of String)
+            For Each item In {main.TSMIbuy_record, main.マニュアル入力ToolStripMenuItem, main.当選検索ToolStripMenuItem, main.出現分析ToolStripMenuItem, main.TSMIlatest_load}
+                WhenShown(Of Form)(Sub(f)
+                                       opened.Add(f.GetType().Name)
+                                       f.Close()
+                                   End Sub)
+                item.PerformClick()
+            Next
+            Assert.Equal({"Buyloto", "N4NewDT", "Check", "N4Analy", "Setting"}, opened)
+
+            main.TextBox7.Text = "30"
+            DialogKey(main, Keys.Escape)
+            Assert.True(main.IsDisposed Or Not main.Visible)
+            Assert.Equal("30", FENVEVO.My.MySettings.Default.Setting6)
+            FENVEVO.My.MySettings.Default.Setting6 = "20"
+            FENVEVO.My.MySettings.Default.Save()
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,94 @@
+Imports FENVEVO
+
+''' <summary>
+''' Registration and download against the licence and results server stand-in on this machine.
+''' </summary>
+<Collection("forms")>
+Public Class ServerTests
+    Implements IClassFixture(Of TestData), IClassFixture(Of LicenceRecord)
+    Private Const Port As Integer = 18091
+    Private ReadOnly data As TestData
+
+    Public Sub New(ByVal data As TestData, ByVal record As LicenceRecord)
+        Me.data = data
+        record.Reset()
+        ChDir(AppDomain.CurrentDomain.BaseDirectory)
+        FENVEVO.My.MySettings.Default("LisenceServerUrl") = "http://127.0.0.1:" & Port & "/cgi/Lisence/exelisence.cgi"
+        FENVEVO.My.MySettings.Default("ResultsServerUrl") = "http://127.0.0.1:" & Port & "/numbers4/results"
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationAsksForEveryFieldAndStaysInTrialWhenRefused()
+        Dim server As New ServerStub.Server(Port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "results.txt"))
+        Dim log As New IO.StringWriter()
+        Dim console0 = Console.Out
+        Console.SetOut(log)
+        Try
+            Using boxes As New MessageBoxes(), main As N4Main = MainTests.StartMain()
+                Dim stillOpen As Boolean
+                WhenShown(Of N4Regist)(Sub(f)
+                                           f.tbxName.Text = "山田"
+                                           f.OK_Button.PerformClick()
+                                           stillOpen = f.Visible
+                                           f.tbxEmail.Text = "a@b.jp"
+                                           f.tbxLisenceKey.Text = "KEY-1"
+                                           f.OK_Button.PerformClick()
+                                       End Sub)
+                main.tsmRegistLisence.PerformClick()
+                Application.DoEvents()
+                Assert.True(stillOpen)
+                Assert.Contains(boxes.Texts, Function(t) t.StartsWith("空欄が有るようです"))
+                Assert.Contains("mode=chk", log.ToString())
+                Assert.True(main.tsmRegistLisence.Enabled)
+                Assert.False(main.tsmLisenceTransfer.Enabled)
+                Assert.Equal(0S, N4_Data.ExeLisence.Entry.checkLicense())
+            End Using
+        Finally
+            Console.SetOut(console0)
+            server.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DownloadStoresTheNewDrawsAndSaysWhenThereIsNothingOrNoServer()
+        Using boxes As New MessageBoxes()
+            ' No server: the message, and nothing changes.
+            Using main As N4Main = MainTests.StartMain()
+                main.自動ダウンロードToolStripMenuItem.PerformClick()
+                Application.DoEvents()
+                Assert.Contains("抽選結果のサーバに接続できませんでした", boxes.Texts)
+                Assert.Equal("1100", main.tstbxSearchEnd.Text)
+            End Using
+
+            Dim server As New ServerStub.Server(Port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "results.txt"))
+            Try
+                ' 設定 turns on the download at start.
+                Using main As N4Main = MainTests.StartMain()
+                    WhenShown(Of Setting)(Sub(f)
+                                              f.chkDownload.Checked = True
+                                              f.OK_Button.PerformClick()
+                                          End Sub)
+                    main.TSMIlatest_load.PerformClick()
+                End Using
+                ' The start stores the new draws; the main window shows them from the next refill.
+                Using main As N4Main = MainTests.StartMain()
+                    Dim stored As New N4_Data.numbers4DataSet
+                    main.Numbers4TableAdapter.Fill(stored.numbers4)
+                    Assert.Equal(1110, stored.numbers4.Count)
+                    Assert.Equal(20, stored.numbers4.FindByTIMES(1101).SUM)
+                    Assert.Equal(2, stored.numbers4.FindByTIMES(1101).ODD)
+                End Using
+                FENVEVO.My.MySettings.Default.Setting12 = False
+                Using main As N4Main = MainTests.StartMain()
+                    Assert.Equal("1110", main.tstbxSearchEnd.Text)
+                    main.自動ダウンロードToolStripMenuItem.PerformClick()
+                    Application.DoEvents()
+                    Assert.Contains("新しい抽選結果はありません", boxes.Texts)
+                End Using
+            Finally
+                FENVEVO.My.MySettings.Default.Setting12 = False
+                server.Stop()
+            End Try
+        End Using
+    End Sub
+End Class
