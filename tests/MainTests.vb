@@ -190,8 +190,17 @@ Public Class MainTests
             DialogKey(main, Keys.Escape)
             Assert.True(main.IsDisposed Or Not main.Visible)
             Assert.Equal("30", FENVEVO.My.MySettings.Default.Setting6)
+        End Using
+        ' The next start restores them where it finds FENVEVO.EXE.config, as in its own folder.
+        IO.File.Copy("FENVEVO.exe.config", "FENVEVO.EXE.config", True)
+        Try
+            Using again As N4Main = StartMain()
+                Assert.Equal("30", again.TextBox7.Text)
+            End Using
+        Finally
+            IO.File.Delete("FENVEVO.EXE.config")
             FENVEVO.My.MySettings.Default.Setting6 = "20"
             FENVEVO.My.MySettings.Default.Save()
-        End Using
+        End Try
     End Sub
 End Class

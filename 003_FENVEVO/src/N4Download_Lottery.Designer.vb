@@ -16,7 +16,7 @@ Partial Class N4Download_Lottery
         '
         'N4Download_Lottery
         '
-        Me.ClientSize = New System.Drawing.Size(324, 48)
+        Me.ClientSize = New System.Drawing.Size(324, 68) ' room below: Mono cuts a caption height off a form with no control box
         Me.ControlBox = False
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog

@@ -681,6 +681,7 @@ Partial Class N4Main
         Me.tstbxSearchEnd.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.tstbxSearchEnd.Name = "tstbxSearchEnd"
         Me.tstbxSearchEnd.Size = New System.Drawing.Size(60, 25)
+        Me.tstbxSearchEnd.Text = "9999" ' Mono never draws the text of a ToolStripTextBox that starts empty.
         Me.tstbxSearchEnd.ToolTipText = "検索終了回数入力。最後にEnter"
         '
         'ToolStripSeparator2
@@ -701,6 +702,7 @@ Partial Class N4Main
         Me.tstbxSearchStep.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.tstbxSearchStep.Name = "tstbxSearchStep"
         Me.tstbxSearchStep.Size = New System.Drawing.Size(50, 25)
+        Me.tstbxSearchStep.Text = "100"
         Me.tstbxSearchStep.ToolTipText = "検索期間を入力。最後にEnter"
         '
         'ToolStripButton1

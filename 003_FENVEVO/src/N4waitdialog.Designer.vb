@@ -44,7 +44,7 @@ Partial Class N4waitdialog
         '
         'N4waitdialog
         '
-        Me.ClientSize = New System.Drawing.Size(344, 118)
+        Me.ClientSize = New System.Drawing.Size(344, 138) ' room below: Mono cuts a caption height off a form with no control box
         Me.ControlBox = False
         Me.Controls.Add(Me.lblMain)
         Me.Controls.Add(Me.lblSub)

@@ -30,7 +30,7 @@ Partial Class TestLaunch
         '
         'TestLaunch
         '
-        Me.ClientSize = New System.Drawing.Size(354, 98)
+        Me.ClientSize = New System.Drawing.Size(354, 118) ' room below: Mono cuts a caption height off a form with no control box
         Me.ControlBox = False
         Me.Controls.Add(Me.lblMessage)
         Me.Controls.Add(Me.btnRegist)
