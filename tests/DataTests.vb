@@ -65,8 +65,9 @@ Public Class DataTests
             Assert.Equal(3L, CLng(Scalar("N4Kounyu.db", "SELECT COUNT(*) FROM kounyu WHERE 購入回数 = 1100")))
 
             frm.btn_check.PerformClick()
-            Dim marks = frm.N4KounyuDataSet.kounyu.Select(Function(r) r.NUM & ":" & r.当選).ToArray()
-            Assert.Equal({"8024:ストレート", "4208:ボックス", "1357:×"}, marks)
+            ' The last ticket has the pattern Enter carried from the one before.
+            Dim marks = frm.N4KounyuDataSet.kounyu.Select(Function(r) r.NUM & ":" & r.購入パターン & ":" & r.当選).ToArray()
+            Assert.Equal({"8024:ストレート:ストレート", "4208:ボックス:ボックス", "1357:ボックス:×"}, marks)
             Dim draw = Scalar("Numbers4.db", "SELECT MONEY_STRA + MONEY_BOX FROM numbers4 WHERE TIMES = 1100")
             Assert.Equal("600 円", frm.TextBox4.Text)
             Assert.Equal(CInt(draw).ToString("#,###,###,##0 円"), frm.TextBox5.Text)

@@ -153,6 +153,7 @@ Public Class MainTests
                                               f.btn_close.PerformClick()
                                           End Sub)
             main.TSMIbuy_record.PerformClick()
+            Assert.True(main.Enabled)
             Dim expected = {0, 1}.Select(Function(i) "1101:" & String.Concat(Enumerable.Range(2, 4).Select(Function(c) CStr(main.dgvForecast(c, i).Value))) & ":セット")
             Assert.Equal(expected.OrderBy(Function(s) s), listed.OrderBy(Function(s) s))
         End Using
@@ -180,9 +181,10 @@ Public Class MainTests
             For Each item In {main.TSMIbuy_record, main.マニュアル入力ToolStripMenuItem, main.当選検索ToolStripMenuItem, main.出現分析ToolStripMenuItem, main.TSMIlatest_load}
                 WhenShown(Of Form)(Sub(f)
                                        opened.Add(f.GetType().Name)
-                                       f.Close()
+                                       If TypeOf f Is N4_Analy.N4Analy Then CType(f, N4_Analy.N4Analy).Button10.PerformClick() Else f.Close()
                                    End Sub)
                 item.PerformClick()
+                Assert.True(main.Enabled, item.Text)
             Next
             Assert.Equal({"Buyloto", "N4NewDT", "Check", "N4Analy", "Setting"}, opened)
 

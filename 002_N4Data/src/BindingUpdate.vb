@@ -11,8 +11,15 @@ Public Module BindingUpdate
         For Each c As Control In parent.Controls
             For Each b As Binding In c.DataBindings
                 b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
-                ' A list box has no change event of SelectedItem to write on.
-                If TypeOf c Is ListBox Then AddHandler CType(c, ListBox).SelectedIndexChanged, Sub() b.WriteValue()
+                ' A list box has no change event of SelectedItem to write on; and where the row holds no
+                ' value, Mono keeps the old selection (.NET clears it), which then never reaches the row.
+                If TypeOf c Is ListBox Then
+                    Dim box As ListBox = CType(c, ListBox)
+                    AddHandler box.SelectedIndexChanged, Sub() b.WriteValue()
+                    AddHandler b.Format, Sub(sender As Object, e As ConvertEventArgs)
+                                             If IsDBNull(e.Value) OrElse e.Value Is Nothing Then box.SelectedIndex = -1
+                                         End Sub
+                End If
             Next
             WriteOnChange(c)
         Next

@@ -140,7 +140,8 @@ Public Class Buyloto
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
-        Me.Dispose()
+        ' Close, not Dispose: Mono leaves the owner of a disposed dialog disabled. The caller disposes it.
+        Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete.Click

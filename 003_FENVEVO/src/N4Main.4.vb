@@ -406,7 +406,7 @@ Partial Public Class N4Main
                 Next j
 
             Next i
-
+            dgvForecast.Invalidate() ' Mono repaints no cell whose Style alone changed.
         End If
     End Sub
 

@@ -177,6 +177,7 @@ Partial Public Class N4Main
                 End If
             Next
         Next
+        dgvForecast.Invalidate() ' Mono repaints no cell whose Style alone changed.
 
     End Sub
     ''' <summary>

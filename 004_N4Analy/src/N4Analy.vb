@@ -682,8 +682,8 @@ Public Class N4Analy
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        ' Disposing the form also closes it.
-        Me.Dispose()
+        ' Close, not Dispose: Mono leaves the owner of a disposed dialog disabled. The caller disposes it.
+        Me.Close()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
