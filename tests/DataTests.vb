@@ -84,6 +84,8 @@ Public Class DataTests
             frm.Show()
             Assert.False(frm.ToolStripButton3.Enabled)
             frm.ToolStripButton1.PerformClick()
+            ' The new record shows empty, not the record that was shown before.
+            Assert.Equal({"", ""}, {frm.TimesTextBox.Text, frm.Numbertxtbox.Text})
             frm.TimesTextBox.Text = "1101"
             frm.DateDateTimePicker.Value = New Date(2015, 3, 23)
             frm.Numbertxtbox.Text = "3665"

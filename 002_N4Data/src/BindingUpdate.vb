@@ -11,6 +11,11 @@ Public Module BindingUpdate
         For Each c As Control In parent.Controls
             For Each b As Binding In c.DataBindings
                 b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                ' An emptied box holds no value, as .NET's formatting reads it; Mono would parse "" into
+                ' the column's type and fail, which also stops a new row's empty values being shown.
+                AddHandler b.Parse, Sub(sender As Object, e As ConvertEventArgs)
+                                        If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
+                                    End Sub
                 ' A list box has no change event of SelectedItem to write on; and where the row holds no
                 ' value, Mono keeps the old selection (.NET clears it), which then never reaches the row.
                 If TypeOf c Is ListBox Then
