@@ -87,7 +87,8 @@ Public Class DataTests
             ' The new record shows empty, not the record that was shown before.
             Assert.Equal({"", ""}, {frm.TimesTextBox.Text, frm.Numbertxtbox.Text})
             frm.TimesTextBox.Text = "1101"
-            frm.DateDateTimePicker.Value = New Date(2015, 3, 23)
+            ' The date left as the picker shows it is saved as shown.
+            Dim shown As String = frm.DateDateTimePicker.Value.ToString("yyyy-MM-dd")
             frm.Numbertxtbox.Text = "3665"
             Assert.Equal({"3", "6", "6", "5", "20", "2", "2"}, {frm.Num1TextBox.Text, frm.Num2TextBox.Text, frm.Num3TextBox.Text, frm.Num4TextBox.Text, frm.txt_sum.Text, frm.odd.Text, frm.Even.Text})
             For Each box In {frm.TextBox1, frm.TextBox2, frm.TextBox3, frm.TextBox4, frm._1st_moneyTextBox, frm._2nd_moneyTextBox, frm._3rd_moneyTextBox, frm._4th_moneyTextBox}
@@ -96,7 +97,7 @@ Public Class DataTests
             frm.ToolStripButton3.PerformClick()
             Application.DoEvents()
             Assert.Contains("更新完了", boxes.Texts)
-            Assert.Equal("3,6,6,5,20,2", CStr(Scalar("Numbers4.db", "SELECT NUM1||','||NUM2||','||NUM3||','||NUM4||','||SUM||','||ODD FROM numbers4 WHERE TIMES = 1101")))
+            Assert.Equal(shown & ",3,6,6,5,20,2", CStr(Scalar("Numbers4.db", "SELECT date(DATE)||','||NUM1||','||NUM2||','||NUM3||','||NUM4||','||SUM||','||ODD FROM numbers4 WHERE TIMES = 1101")))
 
             frm.Numbers4BindingSource.Position = 10
             frm.Button5.PerformClick()

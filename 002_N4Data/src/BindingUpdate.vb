@@ -1,5 +1,5 @@
 ''' <summary>
-''' Two places where Mono's data binding differs from .NET's, which the forms were written for.
+''' Places where Mono's data binding differs from .NET's, which the forms were written for.
 ''' </summary>
 Public Module BindingUpdate
     ''' <summary>
@@ -40,5 +40,14 @@ Public Module BindingUpdate
                                                source.Position = e.NewIndex
                                            End If
                                        End Sub
+        ' A date or number box cannot show "no value" and keeps what it showed; .NET's EndCurrentEdit
+        ' takes that into the new row, Mono's does not, so it is taken as the new row comes up.
+        AddHandler source.CurrentChanged, Sub()
+                                              Dim row As DataRowView = TryCast(source.Current, DataRowView)
+                                              If row Is Nothing OrElse Not row.IsNew Then Exit Sub
+                                              For Each b As Binding In source.CurrencyManager.Bindings
+                                                  If b.PropertyName = "Value" Then b.WriteValue()
+                                              Next
+                                          End Sub
     End Sub
 End Module
