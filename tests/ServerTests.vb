@@ -62,7 +62,21 @@ Public Class ServerTests
 
             Dim server As New ServerStub.Server(Port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "results.txt"))
             Try
-                ' 設定 turns on the download at start.
+                ' The menu stores the new draws, refills and searches up to the new last draw.
+                Using main As N4Main = MainTests.StartMain()
+                    main.自動ダウンロードToolStripMenuItem.PerformClick()
+                    Application.DoEvents()
+                    Assert.Equal("1110", main.tstbxSearchEnd.Text)
+                    Assert.Equal(1110, CInt(main.dgvResult(0, 0).Value))
+                    Assert.Equal(20, main.Numbers4DataSet.numbers4.FindByTIMES(1101).SUM)
+                    Assert.Equal(2, main.Numbers4DataSet.numbers4.FindByTIMES(1101).ODD)
+                    main.自動ダウンロードToolStripMenuItem.PerformClick()
+                    Application.DoEvents()
+                    Assert.Contains("新しい抽選結果はありません", boxes.Texts)
+                End Using
+
+                ' 設定 turns on the download at start, and the start shows the new draws.
+                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Numbers4.db"), IO.Path.Combine(data.Folder, "Numbers4.db"), True)
                 Using main As N4Main = MainTests.StartMain()
                     WhenShown(Of Setting)(Sub(f)
                                               f.chkDownload.Checked = True
@@ -70,20 +84,8 @@ Public Class ServerTests
                                           End Sub)
                     main.TSMIlatest_load.PerformClick()
                 End Using
-                ' The start stores the new draws; the main window shows them from the next refill.
-                Using main As N4Main = MainTests.StartMain()
-                    Dim stored As New N4_Data.numbers4DataSet
-                    main.Numbers4TableAdapter.Fill(stored.numbers4)
-                    Assert.Equal(1110, stored.numbers4.Count)
-                    Assert.Equal(20, stored.numbers4.FindByTIMES(1101).SUM)
-                    Assert.Equal(2, stored.numbers4.FindByTIMES(1101).ODD)
-                End Using
-                FENVEVO.My.MySettings.Default.Setting12 = False
                 Using main As N4Main = MainTests.StartMain()
                     Assert.Equal("1110", main.tstbxSearchEnd.Text)
-                    main.自動ダウンロードToolStripMenuItem.PerformClick()
-                    Application.DoEvents()
-                    Assert.Contains("新しい抽選結果はありません", boxes.Texts)
                 End Using
             Finally
                 FENVEVO.My.MySettings.Default.Setting12 = False

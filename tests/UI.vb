@@ -34,7 +34,7 @@ Public Module UI
     End Function
 
     ''' <summary>
-    ''' Closes every message box that shows while the test runs and collects their texts.
+    ''' Answers every message box that shows while the test runs and collects their texts.
     ''' </summary>
     Public Class MessageBoxes
         Implements IDisposable
@@ -46,7 +46,7 @@ Public Module UI
                                        For Each f As Form In Application.OpenForms
                                            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                                                Texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                                               f.Close()
+                                               f.DialogResult = DialogResult.OK
                                                Exit For
                                            End If
                                        Next

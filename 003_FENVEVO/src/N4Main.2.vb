@@ -111,6 +111,7 @@ Partial Public Class N4Main
             If N4Download_Lottery.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The date is stored only when the download dialog returns OK.
                 My.Settings.Setting9 = Today            '最終アップロード日登録
+                Numbers4TableAdapter.Fill(Numbers4DataSet.numbers4) ' so the first search sees the new draws, as the menu's download does
             End If
         End If
         R.Width = 1194
