@@ -88,7 +88,9 @@ Public Class ServerTests
                     Assert.Equal("1110", main.tstbxSearchEnd.Text)
                 End Using
             Finally
+                ' 設定 saved it on; the next run of the tests must start without a download.
                 FENVEVO.My.MySettings.Default.Setting12 = False
+                FENVEVO.My.MySettings.Default.Save()
                 server.Stop()
             End Try
         End Using
