@@ -43,9 +43,16 @@ Public Class DataTests
 
     <Fact>
     Public Sub PurchaseRecordAddsSavesChecksAndTotals()
+        Dim errors As New List(Of Exception)
+        Dim collect As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
+        AddHandler Application.ThreadException, collect
         Using boxes As New MessageBoxes(), frm As New Buyloto()
             frm.Show()
+            ' 新規 on the empty record paints its first row without an error.
             frm.btn_new.PerformClick()
+            frm.Controls.Find("DataGridView1", True)(0).Refresh()
+            RemoveHandler Application.ThreadException, collect
+            Assert.Empty(errors)
             frm.購入回数TextBox.Text = "1100"
             frm.TextBox1.Text = "8024"
             frm.ListBox1.SelectedIndex = 0
@@ -61,8 +68,10 @@ Public Class DataTests
             Application.DoEvents()
             Assert.Contains("数字は４桁で入力してください", boxes.Texts)
             frm.TextBox1.Text = "1357"
+            ' The empty ticket that Enter leaves last is not saved.
+            PressKey(frm.TextBox1, Keys.Enter)
             frm.btn_update.PerformClick()
-            Assert.Equal(3L, CLng(Scalar("N4Kounyu.db", "SELECT COUNT(*) FROM kounyu WHERE 購入回数 = 1100")))
+            Assert.Equal(3L, CLng(Scalar("N4Kounyu.db", "SELECT COUNT(*) FROM kounyu")))
 
             frm.btn_check.PerformClick()
             ' The last ticket has the pattern Enter carried from the one before.
@@ -75,6 +84,10 @@ Public Class DataTests
             frm.btn_delete.PerformClick()
             Assert.Equal(2L, CLng(Scalar("N4Kounyu.db", "SELECT COUNT(*) FROM kounyu")))
             frm.btn_update.PerformClick()
+        End Using
+        Using frm As New Buyloto()
+            frm.Show()
+            Assert.Equal("400 円", frm.TextBox4.Text)
         End Using
     End Sub
 

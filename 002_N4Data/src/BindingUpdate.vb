@@ -32,13 +32,16 @@ Public Module BindingUpdate
 
     ''' <summary>
     ''' .NET's BindingSource.AddNew makes the new row current; Mono's leaves the position where it was
-    ''' once the list holds a row.
+    ''' once the list holds a row. Mono's list also reports a committed new row as added again, and
+    ''' Mono's grid then shows an extra empty row, and it takes no current row when an empty list
+    ''' gets its first; rebinding after each added row keeps the grid to the list.
     ''' </summary>
     Public Sub FollowAddNew(ByVal source As BindingSource)
         AddHandler source.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
                                            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso source.Position <> e.NewIndex Then
                                                source.Position = e.NewIndex
                                            End If
+                                           If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then source.ResetBindings(False)
                                        End Sub
         ' A date or number box cannot show "no value" and keeps what it showed; .NET's EndCurrentEdit
         ' takes that into the new row, Mono's does not, so it is taken as the new row comes up.

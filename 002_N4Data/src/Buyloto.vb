@@ -162,9 +162,10 @@ Public Class Buyloto
         Try
             ' Column 2 is NUM. If the last row has no number, it is the empty row left by New or
             ' Enter, and it is dropped so it is not saved. On an empty grid the index is -1, the
-            ' line throws, and the failure message is shown.
+            ' line throws, and the failure message is shown. It is removed from the source, since
+            ' Mono's grid removes only its own row and the ticket would still be saved.
             If IsDBNull(DataGridView1(2, Max - 1).Value) Then
-                DataGridView1.Rows.RemoveAt(Max - 1)
+                KounyuBindingSource.RemoveAt(Max - 1)
             End If
 
             Me.Validate()
