@@ -23,8 +23,11 @@ Public Class AnalyTests
             Assert.Equal("1051", frm.tbx_sttimes.Text)
             Assert.Equal(50, Counted(frm))
 
+            ' Enter goes through the key messages, so the end typed stays selected for the buttons.
             frm.ComboBox2.Text = "1060"
-            PressKey(frm.ComboBox2, Keys.Enter)
+            frm.ComboBox2.Focus()
+            SendKeys.SendWait("{ENTER}")
+            Application.DoEvents()
             Assert.Equal("1011", frm.tbx_sttimes.Text)
             Assert.Equal(50, Counted(frm))
 

@@ -77,6 +77,19 @@ Public Class MainTests
             Application.DoEvents()
             Assert.Contains("指定された検索期間が正しくありません", boxes.Texts)
             Assert.Equal(30, main.dgvResult.Rows.Count)
+
+            ' A step over half the end moves the end past the last draw, where it is kept. Draws
+            ' 501 to 1100 have too few draws before them, so that search is refused; the next runs.
+            main.tstbxSearchEnd.Text = "1100"
+            For Each stepText In {"600", "100"}
+                main.tstbxSearchStep.Text = stepText
+                PressKey(main.tstbxSearchStep.Control, Keys.D0)
+                PressKey(main.tstbxSearchStep.Control, Keys.Enter)
+                Application.DoEvents()
+            Next
+            Assert.Equal(2, boxes.Texts.Count)
+            Assert.Equal("1100", main.tstbxSearchEnd.Text)
+            Assert.Equal(100, main.dgvResult.Rows.Count)
         End Using
     End Sub
 
@@ -159,17 +172,35 @@ Public Class MainTests
         End Using
     End Sub
 
+    Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid(0, row)
+        grid.GetType().GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+    End Sub
+
+    ''' <summary>
+    ''' Exactly the candidate digits of the ranks named (letters A to J) are OrangeRed.
+    ''' </summary>
+    Private Shared Sub AssertColoured(ByVal main As N4Main, ByVal ranks As String)
+        Dim digits = ranks.Select(Function(r) CInt(main.dgvRank(0, "ABCDEFGHIJ".IndexOf(r)).Value)).ToList()
+        For Each row As DataGridViewRow In main.dgvForecast.Rows
+            For i = 2 To 5
+                Assert.Equal(digits.Contains(CInt(row.Cells(i).Value)), row.Cells(i).Style.ForeColor = Color.OrangeRed)
+            Next
+        Next
+    End Sub
+
     <Fact>
     Public Sub RankGridsColourTheMatchingCandidateDigits()
         Using main As N4Main = StartMain()
             DialogKey(main, Keys.E)
-            main.dgvRankFrq.CurrentCell = main.dgvRankFrq(0, 0)
-            Dim rank As Integer = "ABCDEFGHIJ".IndexOf(CStr(main.dgvRankFrq(0, 0).Value))
-            Dim digit As Integer = CInt(main.dgvRank(0, rank).Value)
-            For Each row As DataGridViewRow In main.dgvForecast.Rows
-                For i = 2 To 5
-                    Assert.Equal(CInt(row.Cells(i).Value) = digit, row.Cells(i).Style.ForeColor = Color.OrangeRed)
-                Next
+            ' A rank-frequency row whose digit is listed, and a pair without that rank.
+            Dim listed = main.dgvForecast.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) Enumerable.Range(2, 4).Select(Function(i) CInt(r.Cells(i).Value))).ToList()
+            Dim frq As Integer = Enumerable.Range(0, 10).First(Function(r) listed.Contains(CInt(main.dgvRank(0, "ABCDEFGHIJ".IndexOf(CStr(main.dgvRankFrq(0, r).Value))).Value)))
+            Dim pair As Integer = Enumerable.Range(0, main.dgvRankPair.Rows.Count).First(Function(r) Not CStr(main.dgvRankPair(0, r).Value).Contains(CStr(main.dgvRankFrq(0, frq).Value)))
+            ' A click on one grid colours its own row only, after a click on the other, both ways.
+            For Each click In {(main.dgvRankPair, pair), (main.dgvRankFrq, frq), (main.dgvRankPair, pair)}
+                ClickRow(click.Item1, click.Item2)
+                AssertColoured(main, CStr(click.Item1(0, click.Item2).Value))
             Next
         End Using
     End Sub

@@ -545,8 +545,9 @@ Partial Public Class N4Main
             Exit Sub
         End If
 
-        ' The range end minus the step minus the TextBox7 value must leave at least one draw.
-        If tstbxSearchEnd.Text - tstbxSearchStep.Text - TextBox7.Text < 1 Then
+        ' The range end minus the step minus the TextBox7 value must leave at least one draw, and
+        ' the step draws before the start, from which Test_parameter scores each draw, must be stored.
+        If tstbxSearchEnd.Text - tstbxSearchStep.Text - TextBox7.Text < 1 OrElse ToolStripTextBox2.Text - tstbxSearchStep.Text < 1 Then
             MsgBox("指定された検索期間が正しくありません")
             Exit Sub
         End If

@@ -114,6 +114,8 @@ Partial Public Class N4Main
             ' step. With end 30 and step 20 the start is 11, so the end becomes 31.
             If Me.tstbxSearchEnd.Text - (2 * Me.tstbxSearchStep.Text) < 0 Then
                 Me.tstbxSearchEnd.Text = CShort(Me.tstbxSearchStep.Text) + CShort(Me.ToolStripTextBox2.Text)
+                ' An end moved past the last stored draw is kept at it, as a typed end is.
+                If CShort(Me.tstbxSearchEnd.Text) > Numbers4DataSet.numbers4.Count Then ToolStripTextBox3_KeyUp(Nothing, Nothing)
             End If
         Else
 
@@ -140,8 +142,9 @@ Partial Public Class N4Main
 
     Private Sub dgvRankPair_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRankPair.SelectionChanged
         Dim index As Short = Me.dgvRankPair.CurrentRow.Index
-        ' Mono selects a row added to the grid before it fills the row's cells.
-        If Me.dgvRankPair.Item(0, index).Value Is Nothing Then Exit Sub
+        ' Mono selects a row added to the grid before it fills the row's cells. A selection cleared
+        ' by a click on the other grid paints nothing.
+        If Me.dgvRankPair.Item(0, index).Value Is Nothing OrElse Me.dgvRankPair.SelectedRows.Count = 0 Then Exit Sub
 
         '番号ランク一覧の選択を解除する
         Me.dgvRank.ClearSelection()
@@ -228,6 +231,8 @@ Partial Public Class N4Main
     Private Sub dgvRankFrq_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRankFrq.SelectionChanged
 
         Dim index As Short = Me.dgvRankFrq.CurrentRow.Index
+        ' A selection cleared by a click on the other grid or by a new search paints nothing.
+        If Me.dgvRankFrq.SelectedRows.Count = 0 Then Exit Sub
         '色を変える
         changeCellForecolor()
 

@@ -905,6 +905,8 @@ Public Class N4Analy
 
     Private Sub ComboBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox2.KeyDown
         If e.KeyCode = Keys.Enter Then
+            ' Mono's combo box drops its selected item on the Enter character, which the buttons read.
+            e.SuppressKeyPress = True
             ' The list begins at draw 1000, so lower numbers have no item. A typed number n
             ' selects index n - 1000.
             If CType(ComboBox2.Text, Integer) < 1000 Then
