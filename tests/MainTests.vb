@@ -3,8 +3,10 @@ Imports FENVEVO
 <Collection("forms")>
 Public Class MainTests
     Implements IClassFixture(Of TestData), IClassFixture(Of LicenceRecord)
+    Private ReadOnly record As LicenceRecord
 
     Public Sub New(ByVal data As TestData, ByVal record As LicenceRecord)
+        Me.record = record
         record.Reset()
         ' The program starts in its own folder, where it finds FENVEVO.EXE.config.
         ChDir(AppDomain.CurrentDomain.BaseDirectory)
@@ -23,6 +25,19 @@ Public Class MainTests
         main.Show()
         trialText = text
         Return main
+    End Function
+
+    ''' <summary>
+    ''' What バージョン情報 shows of the licence.
+    ''' </summary>
+    Friend Shared Function VersionText(ByVal main As N4Main) As String
+        Dim shown As String = Nothing
+        WhenShown(Of FENVEVO.Version)(Sub(f)
+                                          shown = f.lblLisence.Text
+                                          f.Close()
+                                      End Sub)
+        main.tsmVersionInfo.PerformClick()
+        Return shown
     End Function
 
     Private Shared Sub Search(ByVal main As N4Main, ByVal last As String)
@@ -48,14 +63,41 @@ Public Class MainTests
             Assert.True(main.dgvRankPair.Rows.Count > 0)
             Assert.Contains(main.gbPrimaryNum.Controls.Cast(Of Control)(), Function(r) r.BackColor = Color.LimeGreen)
 
-            Dim shown As String = Nothing
-            WhenShown(Of FENVEVO.Version)(Sub(f)
-                                              shown = f.lblLisence.Text
-                                              f.Close()
-                                          End Sub)
-            main.tsmVersionInfo.PerformClick()
-            Assert.Equal("試用版　残り 14 日", shown)
+            Assert.Equal("試用版　残り 14 日", VersionText(main))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Starts as from the program's folder, where FENVEVO.EXE.config is, with the settings read anew.
+    ''' </summary>
+    Private Shared Function StartAgain(Optional ByRef trialText As String = Nothing) As N4Main
+        IO.File.Copy("FENVEVO.exe.config", "FENVEVO.EXE.config", True)
+        FENVEVO.My.MySettings.Default.Reload()
+        Return StartMain(trialText)
+    End Function
+
+    <Fact>
+    Public Sub SettingsOkKeepsTheOtherSettingsAndTheNextStartDaysLeftAreItsOwn()
+        Try
+            ' A first start's settings, 設定's OK, then a close that does not save: the next start
+            ' reads every setting.
+            For Each config In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories).Where(Function(f) f.Contains("N4Tests"))
+                IO.File.Delete(config)
+            Next
+            Using main As N4Main = StartAgain()
+                WhenShown(Of Setting)(Sub(f) f.OK_Button.PerformClick())
+                main.TSMIlatest_load.PerformClick()
+            End Using
+            record.SetValue("FirstLaunch", Today.AddDays(-5).ToString("yyyy-MM-dd"))
+            Dim trial As String = Nothing
+            Using again As N4Main = StartAgain(trial)
+                Assert.Equal("100", again.tstbxSearchStep.Text)
+                Assert.Contains("9 日", trial)
+                Assert.Equal("試用版　残り 9 日", VersionText(again))
+            End Using
+        Finally
+            IO.File.Delete("FENVEVO.EXE.config")
+        End Try
     End Sub
 
     <Fact>

@@ -12,41 +12,74 @@ Public Class ServerTests
     Public Sub New(ByVal data As TestData, ByVal record As LicenceRecord)
         Me.data = data
         record.Reset()
+        ' The user and key that a start read from a stored licence belong to that start.
+        N4Main.UserName = ""
+        N4Main.UserEMail = ""
+        N4Main.UserLisenceKey = ""
         ChDir(AppDomain.CurrentDomain.BaseDirectory)
         FENVEVO.My.MySettings.Default("LisenceServerUrl") = "http://127.0.0.1:" & Port & "/cgi/Lisence/exelisence.cgi"
         FENVEVO.My.MySettings.Default("ResultsServerUrl") = "http://127.0.0.1:" & Port & "/numbers4/results"
     End Sub
 
-    <Fact>
-    Public Sub RegistrationAsksForEveryFieldAndStaysInTrialWhenRefused()
+    ''' <summary>
+    ''' Runs body with the stand-in server up and returns what the server logged.
+    ''' </summary>
+    Private Shared Function ServerLog(ByVal body As Action) As String
         Dim server As New ServerStub.Server(Port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "results.txt"))
         Dim log As New IO.StringWriter()
         Dim console0 = Console.Out
         Console.SetOut(log)
         Try
-            Using boxes As New MessageBoxes(), main As N4Main = MainTests.StartMain()
-                Dim stillOpen As Boolean
-                WhenShown(Of N4Regist)(Sub(f)
-                                           f.tbxName.Text = "山田"
-                                           f.OK_Button.PerformClick()
-                                           stillOpen = f.Visible
-                                           f.tbxEmail.Text = "a@b.jp"
-                                           f.tbxLisenceKey.Text = "KEY-1"
-                                           f.OK_Button.PerformClick()
-                                       End Sub)
-                main.tsmRegistLisence.PerformClick()
-                Application.DoEvents()
-                Assert.True(stillOpen)
-                Assert.Contains(boxes.Texts, Function(t) t.StartsWith("空欄が有るようです"))
-                Assert.Contains("mode=chk", log.ToString())
-                Assert.True(main.tsmRegistLisence.Enabled)
-                Assert.False(main.tsmLisenceTransfer.Enabled)
-                Assert.Equal(0S, N4_Data.ExeLisence.Entry.checkLicense())
-            End Using
+            body()
         Finally
             Console.SetOut(console0)
             server.Stop()
         End Try
+        Return log.ToString()
+    End Function
+
+    <Fact>
+    Public Sub RegistrationAsksForEveryFieldAndStaysInTrialWhenRefused()
+        Dim log As String = ServerLog(
+            Sub()
+                Using boxes As New MessageBoxes(), main As N4Main = MainTests.StartMain()
+                    Dim stillOpen As Boolean
+                    WhenShown(Of N4Regist)(Sub(f)
+                                               f.tbxName.Text = "山田"
+                                               f.OK_Button.PerformClick()
+                                               stillOpen = f.Visible
+                                               f.tbxEmail.Text = "a@b.jp"
+                                               f.tbxLisenceKey.Text = "KEY-1"
+                                               f.OK_Button.PerformClick()
+                                           End Sub)
+                    main.tsmRegistLisence.PerformClick()
+                    Application.DoEvents()
+                    Assert.True(stillOpen)
+                    Assert.Contains(boxes.Texts, Function(t) t.StartsWith("空欄が有るようです"))
+                    Assert.True(main.tsmRegistLisence.Enabled)
+                    Assert.False(main.tsmLisenceTransfer.Enabled)
+                    Assert.Equal(0S, N4_Data.ExeLisence.Entry.checkLicense())
+                End Using
+            End Sub)
+        Assert.Contains("mode=chk", log)
+    End Sub
+
+    <Fact>
+    Public Sub StoredLicenceIsShownAndSentForTransfer()
+        ' The test's own stored record; the stand-in still refuses the transfer.
+        N4_Data.ExeLisence.Entry.registLisenceKey("山田,a@b.jp,KEY-1")
+        N4_Data.ExeLisence.Entry.RegistWhereLisence(True)
+        Dim log As String = ServerLog(
+            Sub()
+                Using boxes As New MessageBoxes(), main As New N4Main()
+                    main.Show()
+                    Assert.Equal("登録ユーザ : 山田" & vbCrLf & "ライセンスキー : KEY-1", MainTests.VersionText(main))
+                    WhenShown(Of RegistTrasnfer)(Sub(f) f.OK_Button.PerformClick())
+                    main.tsmLisenceTransfer.PerformClick()
+                    Assert.True(main.Visible)
+                End Using
+            End Sub)
+        Assert.Contains("key2=KEY-1", log)
     End Sub
 
     <Fact>

@@ -75,6 +75,7 @@ Partial Public Class N4Main
                 End If
 
             Case 99                     '登録によるライセンス
+                getRegistValue()
                 If CheckWhereLisence() Then
                     tsmRegistLisence.Enabled = False    'レジストリに登録無
                     flagProbation = False
@@ -192,7 +193,6 @@ Partial Public Class N4Main
             CheckBox8.Checked = My.Settings.Setting11
             CheckBox9.Checked = My.Settings.Setting13
             CheckBox10.Checked = My.Settings.Setting14
-            RemainDays = My.Settings.Setting20
             ServerFlag = My.Settings.Setting21
             If My.Settings.Setting16 Then
                 Me.RadioButton7.Checked = True

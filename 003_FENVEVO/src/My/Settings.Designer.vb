@@ -23,6 +23,17 @@ Namespace My
 #End If
 #End Region
 
+        ''' <summary>
+        ''' Mono's save writes each setting not assigned in this session as an empty value, which the
+        ''' next start cannot read, so each setting is first given its own value.
+        ''' </summary>
+        Public Overrides Sub Save()
+            For Each p As Global.System.Configuration.SettingsProperty In Me.Properties
+                Me(p.Name) = Me(p.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
 
