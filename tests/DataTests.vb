@@ -43,16 +43,11 @@ Public Class DataTests
 
     <Fact>
     Public Sub PurchaseRecordAddsSavesChecksAndTotals()
-        Dim errors As New List(Of Exception)
-        Dim collect As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
-        AddHandler Application.ThreadException, collect
         Using boxes As New MessageBoxes(), frm As New Buyloto()
             frm.Show()
             ' 新規 on the empty record paints its first row without an error.
             frm.btn_new.PerformClick()
-            frm.Controls.Find("DataGridView1", True)(0).Refresh()
-            RemoveHandler Application.ThreadException, collect
-            Assert.Empty(errors)
+            Assert.Empty(PaintErrors(frm.Controls.Find("DataGridView1", True)(0)))
             frm.購入回数TextBox.Text = "1100"
             frm.TextBox1.Text = "8024"
             frm.ListBox1.SelectedIndex = 0
@@ -68,8 +63,10 @@ Public Class DataTests
             Application.DoEvents()
             Assert.Contains("数字は４桁で入力してください", boxes.Texts)
             frm.TextBox1.Text = "1357"
-            ' The empty ticket that Enter leaves last is not saved.
+            ' The empty tickets that Enter and 新規 leave, last or not, are not saved.
             PressKey(frm.TextBox1, Keys.Enter)
+            frm.btn_new.PerformClick()
+            frm.btn_new.PerformClick()
             frm.btn_update.PerformClick()
             Assert.Equal(3L, CLng(Scalar("N4Kounyu.db", "SELECT COUNT(*) FROM kounyu")))
 

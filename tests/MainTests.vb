@@ -132,6 +132,10 @@ Public Class MainTests
             Assert.Equal(2, boxes.Texts.Count)
             Assert.Equal("1100", main.tstbxSearchEnd.Text)
             Assert.Equal(100, main.dgvResult.Rows.Count)
+
+            ' The grids repaint while the step box is emptied for a new step.
+            main.tstbxSearchStep.Text = ""
+            Assert.Empty(PaintErrors(main.dgvRank, main.dgvGroupPair))
         End Using
     End Sub
 

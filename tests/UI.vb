@@ -13,6 +13,20 @@ Public Module UI
     End Function
 
     ''' <summary>
+    ''' Repaints the controls at once and returns the exceptions that their painting raised.
+    ''' </summary>
+    Public Function PaintErrors(ByVal ParamArray controls As Control()) As List(Of Exception)
+        Dim errors As New List(Of Exception)
+        Dim collect As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
+        AddHandler Application.ThreadException, collect
+        For Each control In controls
+            control.Refresh()
+        Next
+        RemoveHandler Application.ThreadException, collect
+        Return errors
+    End Function
+
+    ''' <summary>
     ''' Runs answer on the next visible form of type T (a message box is a Form under Mono) once it
     ''' shows, then counts it.
     ''' </summary>

@@ -160,13 +160,16 @@ Public Class Buyloto
         Cursor.Current = Cursors.WaitCursor
         Dim Max As Short = DataGridView1.Rows.Count
         Try
-            ' Column 2 is NUM. If the last row has no number, it is the empty row left by New or
-            ' Enter, and it is dropped so it is not saved. On an empty grid the index is -1, the
-            ' line throws, and the failure message is shown. It is removed from the source, since
-            ' Mono's grid removes only its own row and the ticket would still be saved.
+            ' Column 2 is NUM. A row without a number is an empty row left by New or Enter, last
+            ' or not, and it is dropped so it is not saved. On an empty grid the index is -1, the
+            ' first line throws, and the failure message is shown. It is removed from the source,
+            ' since Mono's grid removes only its own row and the ticket would still be saved.
             If IsDBNull(DataGridView1(2, Max - 1).Value) Then
                 KounyuBindingSource.RemoveAt(Max - 1)
             End If
+            For i As Integer = Max - 2 To 0 Step -1
+                If IsDBNull(DataGridView1(2, i).Value) Then KounyuBindingSource.RemoveAt(i)
+            Next
 
             Me.Validate()
             Me.KounyuBindingSource.EndEdit()

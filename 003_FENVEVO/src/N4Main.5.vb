@@ -293,9 +293,8 @@ Partial Public Class N4Main
 
     End Sub
     Private Sub datagridview13_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvRank.CellFormatting
-        ' The step box must hold a number whenever the rank grid repaints, because its text is
-        ' converted on every formatting call.
-        Dim step_time As Short = Me.tstbxSearchStep.Text
+        ' The step box is read on every formatting call, also while it is empty or partly typed.
+        Dim step_time As Short = Val(Me.tstbxSearchStep.Text)
         If e.ColumnIndex = dgvRank.Columns(2).Index AndAlso e.Value IsNot Nothing Then
             If e.Value >= step_time Then
                 e.CellStyle.BackColor = Color.Aquamarine
@@ -336,7 +335,7 @@ Partial Public Class N4Main
         ' redone on every formatting call.
         For Each row As DataGridViewRow In dgvRank.Rows
 
-            If CInt(row.Cells(2).Value) >= CInt(Me.tstbxSearchStep.Text) Then
+            If CInt(row.Cells(2).Value) >= Val(Me.tstbxSearchStep.Text) Then
                 rankcount += 1
             End If
 
