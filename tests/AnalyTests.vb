@@ -35,10 +35,21 @@ Public Class AnalyTests
             frm.Button5.PerformClick()
             Assert.Equal(10, Counted(frm))
 
-            frm.ComboBox2.Text = "999"
+            ' An end past the latest draw takes the latest; an emptied period keeps the start.
+            frm.ComboBox2.Text = "2000"
             PressKey(frm.ComboBox2, Keys.Enter)
+            Assert.Equal({"1100", "1051"}, {CStr(frm.ComboBox2.SelectedItem), frm.tbx_sttimes.Text})
+            frm.tbx_kikan.Text = ""
+            frm.ComboBox2.SelectedIndex = 50
+            Assert.Equal("1051", frm.tbx_sttimes.Text)
+
+            ' Below 1000, or no number, has no draw in the list.
+            For Each typed In {"999", "abc"}
+                frm.ComboBox2.Text = typed
+                PressKey(frm.ComboBox2, Keys.Enter)
+            Next
             Application.DoEvents()
-            Assert.Contains("１０００回以上の指定をしてください", boxes.Texts)
+            Assert.Equal(2, boxes.Texts.Where(Function(t) t = "１０００回以上の指定をしてください").Count())
         End Using
     End Sub
 End Class

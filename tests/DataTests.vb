@@ -81,10 +81,31 @@ Public Class DataTests
             frm.btn_delete.PerformClick()
             Assert.Equal(2L, CLng(Scalar("N4Kounyu.db", "SELECT COUNT(*) FROM kounyu")))
             frm.btn_update.PerformClick()
+            ' A new ticket's empty result leaves the marks of the other rows.
+            frm.btn_new.PerformClick()
+            Dim grid As DataGridView = CType(frm.Controls.Find("DataGridView1", True)(0), DataGridView)
+            Dim cell As New DataGridViewCellFormattingEventArgs(5, 0, grid(5, 0).Value, GetType(String), New DataGridViewCellStyle())
+            grid.GetType().GetMethod("OnCellFormatting", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {cell})
+            Assert.Equal(If(CStr(grid(5, 0).Value) = "ストレート", Color.Red, Color.Yellow), cell.CellStyle.BackColor)
         End Using
         Using frm As New Buyloto()
             frm.Show()
             Assert.Equal("400 円", frm.TextBox4.Text)
+            ' A ボックス and a セット ticket on the drawn number are paid the box and the
+            ' set-straight price; tickets without a draw number are passed over.
+            Dim won As Integer = Integer.Parse(frm.TextBox5.Text.Replace(",", "").Replace(" 円", ""))
+            frm.btn_new.PerformClick()
+            frm.購入回数TextBox.Text = "1100"
+            frm.TextBox1.Text = "8024"
+            frm.ListBox1.SelectedIndex = 1
+            PressKey(frm.TextBox1, Keys.Enter)
+            frm.TextBox1.Text = "8024"
+            frm.ListBox1.SelectedIndex = 2
+            frm.btn_new.PerformClick()
+            frm.btn_new.PerformClick()
+            frm.btn_check.PerformClick()
+            Dim draw = frm.Numbers4DataSet.numbers4.FindByTIMES(1100)
+            Assert.Equal((won + draw.MONEY_BOX + draw.MONEY_SSTR).ToString("#,###,###,##0 円"), frm.TextBox5.Text)
         End Using
     End Sub
 
@@ -99,6 +120,16 @@ Public Class DataTests
             frm.TimesTextBox.Text = "1101"
             ' The date left as the picker shows it is saved as shown.
             Dim shown As String = frm.DateDateTimePicker.Value.ToString("yyyy-MM-dd")
+            ' Without a number the database refuses the draw: Enter in the last money box and 保存
+            ' say so, and 保存 stays enabled for the next try.
+            PressKey(frm._4th_moneyTextBox, Keys.Enter)
+            frm.ToolStripButton3.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(2, boxes.Texts.Where(Function(t) t = "更新できませんでした").Count())
+            Assert.True(frm.ToolStripButton3.Enabled)
+            ' A letter in the number counts as 0.
+            frm.Numbertxtbox.Text = "12a4"
+            Assert.Equal("7", frm.txt_sum.Text)
             frm.Numbertxtbox.Text = "3665"
             Assert.Equal({"3", "6", "6", "5", "20", "2", "2"}, {frm.Num1TextBox.Text, frm.Num2TextBox.Text, frm.Num3TextBox.Text, frm.Num4TextBox.Text, frm.txt_sum.Text, frm.odd.Text, frm.Even.Text})
             For Each box In {frm.TextBox1, frm.TextBox2, frm.TextBox3, frm.TextBox4, frm._1st_moneyTextBox, frm._2nd_moneyTextBox, frm._3rd_moneyTextBox, frm._4th_moneyTextBox}
@@ -114,9 +145,17 @@ Public Class DataTests
             Assert.Equal(9, frm.Numbers4BindingSource.Position)
             frm.Button6.PerformClick()
             Assert.Equal(10, frm.Numbers4BindingSource.Position)
+            ' A delete written with a draw that the database refuses says so.
+            frm.ToolStripButton1.PerformClick()
+            frm.TimesTextBox.Text = "1102"
             frm.Numbers4BindingSource.Position = frm.Numbers4BindingSource.Find("TIMES", 1101)
             frm.ToolStripButton2.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(3, boxes.Texts.Where(Function(t) t = "更新できませんでした").Count())
             Assert.Equal(0L, CLng(Scalar("Numbers4.db", "SELECT COUNT(*) FROM numbers4 WHERE TIMES = 1101")))
+            ' 削除 on an empty table does nothing.
+            frm.Numbers4DataSet.numbers4.Clear()
+            frm.ToolStripButton2.PerformClick()
         End Using
     End Sub
 End Class

@@ -110,6 +110,10 @@ Public Class MainTests
             Assert.True(main.btn_touchack.Enabled)
 
             main.tstbxSearchStep.Text = "30"
+            ' A step pasted with the mouse leaves the start: the averages are over the draws shown.
+            main.ToolStripButton1.PerformClick()
+            Dim sums = main.Numbers4DataSet.numbers4.Where(Function(r) r.TIMES >= 951 And r.TIMES <= 1050).Select(Function(r) r.NUM1 + r.NUM2 + r.NUM3 + r.NUM4)
+            Assert.Equal("平均:" & CInt(sums.Average()), main.lblAVGSum.Text)
             PressKey(main.tstbxSearchStep.Control, Keys.D0)
             DialogKey(main, Keys.S)
             Assert.Equal(30, main.dgvResult.Rows.Count)

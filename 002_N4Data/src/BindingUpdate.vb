@@ -13,8 +13,13 @@ Public Module BindingUpdate
                 b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
                 ' An emptied box holds no value, as .NET's formatting reads it; Mono would parse "" into
                 ' the column's type and fail, which also stops a new row's empty values being shown.
+                ' Text that does not parse leaves the row's value, as .NET's formatting binding does;
+                ' Mono's throws from the control's change event.
                 AddHandler b.Parse, Sub(sender As Object, e As ConvertEventArgs)
                                         If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
+                                        If TypeOf e.Value Is String AndAlso Not ComponentModel.TypeDescriptor.GetConverter(e.DesiredType).IsValid(e.Value) Then
+                                            e.Value = CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField)
+                                        End If
                                     End Sub
                 ' A list box has no change event of SelectedItem to write on; and where the row holds no
                 ' value, Mono keeps the old selection (.NET clears it), which then never reaches the row.

@@ -79,9 +79,9 @@ Public Class Buyloto
             ' including draws not yet loaded.
             Money_total += Kakeru * 200
 
-            ' Purchases whose draw number is beyond the loaded draw count add to the cost but not
-            ' to the winnings.
-            If kounyu_Row.購入回数 <= Max_Count Then
+            ' Purchases without a draw number, or whose draw number is beyond the loaded draw
+            ' count, add to the cost but not to the winnings.
+            If Not kounyu_Row.Is購入回数Null AndAlso kounyu_Row.購入回数 <= Max_Count Then
                 Try
                     count_flag = True
                     If kounyu_Row.当選 <> "×" Then
@@ -94,10 +94,10 @@ Public Class Buyloto
                                 kounyu_Row.当選金額 = tousen_row.MONEY_STRA * Kakeru
 
                             Else
-                                ' A straight result on any pattern other than ストレート pays the
-                                ' set-straight price plus the set-box price for each unit.
-                                Money_temp += (tousen_row.MONEY_SSTR + tousen_row.MONEY_SBOX) * Kakeru
-                                kounyu_Row.当選金額 = (tousen_row.MONEY_SSTR + tousen_row.MONEY_SBOX) * Kakeru
+                                ' A straight result pays a ボックス ticket the box price and a セット
+                                ' ticket the set-straight price for each unit.
+                                Money_temp += If(kounyu_Row.購入パターン = "ボックス", tousen_row.MONEY_BOX, tousen_row.MONEY_SSTR) * Kakeru
+                                kounyu_Row.当選金額 = If(kounyu_Row.購入パターン = "ボックス", tousen_row.MONEY_BOX, tousen_row.MONEY_SSTR) * Kakeru
                             End If
                         ElseIf kounyu_Row.当選 = "ボックス" Then
                             If kounyu_Row.購入パターン = "ボックス" Then
@@ -273,8 +273,9 @@ Public Class Buyloto
 
         For Each kounyu_Row In N4KounyuDataSet.kounyu.Rows
 
-            ' Purchases for draws not yet loaded keep their previous 当選 value.
-            If kounyu_Row.購入回数 <= Max_Count Then
+            ' Purchases without a draw number, or for draws not yet loaded, keep their previous
+            ' 当選 value.
+            If Not kounyu_Row.Is購入回数Null AndAlso kounyu_Row.購入回数 <= Max_Count Then
                 Try
                     count_flag = True
                     tousen_row = Numbers4DataSet.numbers4.FindByTIMES(kounyu_Row.購入回数)
@@ -379,7 +380,7 @@ Public Class Buyloto
 
     Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
 
-        Dim LastRow As Short = DataGridView1.CurrentRow.Index
+        Dim LastRow As Short = e.RowIndex
 
         If Not IsDBNull(DataGridView1(5, LastRow).Value) Then
             If e.ColumnIndex = DataGridView1.Columns("Column6").Index AndAlso Not IsDBNull(e.Value) = True Then

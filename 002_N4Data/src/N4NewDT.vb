@@ -20,18 +20,18 @@ Public Class N4NewDT
     '四桁合計
     Private Function num_sum() As Integer
         Dim sum As Integer = 0
-        ' Blank digits add 0; CInt throws on text that is not numeric.
+        ' Blank digits and characters that are not digits add 0.
         If Num1TextBox.Text <> "" Then
-            sum += CInt(Num1TextBox.Text)
+            sum += Val(Num1TextBox.Text)
         End If
         If Num2TextBox.Text <> "" Then
-            sum += CInt(Num2TextBox.Text)
+            sum += Val(Num2TextBox.Text)
         End If
         If Num3TextBox.Text <> "" Then
-            sum += CInt(Num3TextBox.Text)
+            sum += Val(Num3TextBox.Text)
         End If
         If Num4TextBox.Text <> "" Then
-            sum += CInt(Num4TextBox.Text)
+            sum += Val(Num4TextBox.Text)
         End If
         Return sum
     End Function
@@ -40,22 +40,22 @@ Public Class N4NewDT
     Private Function odd_even() As Integer
         Dim cod As Integer = 0
         If Num1TextBox.Text <> "" Then
-            If Int(Num1TextBox.Text) Mod 2 = 1 Then
+            If Val(Num1TextBox.Text) Mod 2 = 1 Then
                 cod += 1
             End If
         End If
         If Num2TextBox.Text <> "" Then
-            If Int(Num2TextBox.Text) Mod 2 = 1 Then
+            If Val(Num2TextBox.Text) Mod 2 = 1 Then
                 cod += 1
             End If
         End If
         If Num3TextBox.Text <> "" Then
-            If Int(Num3TextBox.Text) Mod 2 = 1 Then
+            If Val(Num3TextBox.Text) Mod 2 = 1 Then
                 cod += 1
             End If
         End If
         If Num4TextBox.Text <> "" Then
-            If Int(Num4TextBox.Text) Mod 2 = 1 Then
+            If Val(Num4TextBox.Text) Mod 2 = 1 Then
                 cod += 1
             End If
         End If
@@ -99,10 +99,16 @@ Public Class N4NewDT
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         '現在のレコードを削除
-        Numbers4BindingSource.RemoveCurrent()
-        ' A deletion is written to the database at once, without the save button.
-        Numbers4TableAdapter.Update(Numbers4DataSet.numbers4)
-        ToolStripButton3.Enabled = True
+        If Numbers4BindingSource.Count <> 0 Then
+            Numbers4BindingSource.RemoveCurrent()
+            ' A deletion is written to the database at once, without the save button.
+            Try
+                Numbers4TableAdapter.Update(Numbers4DataSet.numbers4)
+            Catch ex As Exception
+                MsgBox("更新できませんでした")
+            End Try
+            ToolStripButton3.Enabled = True
+        End If
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
@@ -113,13 +119,11 @@ Public Class N4NewDT
             Me.Numbers4BindingSource.EndEdit()
             Me.Numbers4TableAdapter.Update(Me.Numbers4DataSet.numbers4)
             MsgBox("更新完了")
+            ' Only a save that succeeded disables the button, so a failed save can be retried.
+            ToolStripButton3.Enabled = False
         Catch ex As Exception
             MsgBox("更新できませんでした")
         End Try
-
-        ' Runs whether or not the update succeeded, so a failed save must be retried after a new
-        ' add or delete.
-        ToolStripButton3.Enabled = False
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
@@ -164,10 +168,14 @@ Public Class N4NewDT
 
     Private Sub _4th_moneyTextBox_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles _4th_moneyTextBox.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Me.Numbers4BindingSource.EndEdit()
-            ' Pressing Enter in this box writes to the database straight away, with no message and
-            ' no change to the save button.
-            Me.Numbers4TableAdapter.Update(Me.Numbers4DataSet.numbers4)
+            ' Pressing Enter in this box writes to the database straight away, with no change to
+            ' the save button and a message only when the write fails.
+            Try
+                Me.Numbers4BindingSource.EndEdit()
+                Me.Numbers4TableAdapter.Update(Me.Numbers4DataSet.numbers4)
+            Catch ex As Exception
+                MsgBox("更新できませんでした")
+            End Try
         End If
     End Sub
 

@@ -505,7 +505,7 @@ Partial Public Class N4Main
                 ' is split into hundreds and remainder, so 203 gives full_k 2 and sqr_k 3; any
                 ' nonzero part rejects.
                 sum_lmt1 = Check_Tousen(S_Num, retRank - TextBox7.Text, retRank, False, Kanden_Sum)
-                full_k = sum_lmt1 / 100
+                full_k = sum_lmt1 \ 100
                 sqr_k = sum_lmt1 - full_k * 100
                 If sqr_k <> 0 Or full_k <> 0 Then
                     Group_Pattern = False
@@ -515,7 +515,7 @@ Partial Public Class N4Main
                 ' The range is the last 1000 draws, e.g. 4001 to 5000. The candidate is rejected
                 ' when both parts together exceed 5.
                 sum_lmt1 = Check_Tousen(S_Num, retRank - 1000 + 1, retRank, False, Kanden_Sum)
-                full_k = sum_lmt1 / 100
+                full_k = sum_lmt1 \ 100
                 sqr_k = sum_lmt1 - full_k * 100
                 If (full_k + sqr_k) > 5 Then Group_Pattern = False
             End If

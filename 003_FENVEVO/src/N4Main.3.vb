@@ -457,6 +457,8 @@ Partial Public Class N4Main
         Dim Pre_Search_Period As Short
         Dim ss As String = ""
 
+        ' A click on a header of the empty grid leaves no current row.
+        If dgvForecast.CurrentRow Is Nothing Then Exit Sub
         Row = dgvForecast.CurrentRow.Index
         Total = Numbers4DataSet.numbers4.Count
         Search_Remain = tstbxSearchEnd.Text
@@ -495,6 +497,8 @@ Partial Public Class N4Main
         Dim ss2 As String
         Dim Pre_Search_Period As Short
 
+        ' Clearing the rows for a new search leaves no current row.
+        If dgvResult.CurrentRow Is Nothing Then Exit Sub
         i = dgvResult.CurrentRow.Index
         ' Mono selects a row added to the grid before it fills the row's cells.
         If dgvResult(0, i).Value Is Nothing Then Exit Sub

@@ -297,8 +297,9 @@ Partial Public Class N4Main
         Next i
         dgvRankPair.Sort(Column25, System.ComponentModel.ListSortDirection.Descending)
         dgvRankPair.ClearSelection()
-        lblAVGSum.Text = ("平均:" + CStr(CInt(Num_Time / CDbl(tstbxSearchStep.Text))))
-        lblAVGRank.Text = ("平均:" + CStr(CInt(Rank_Time / CDbl(tstbxSearchStep.Text))))
+        ' Both sums run over the draws ST_data to ED_data.
+        lblAVGSum.Text = ("平均:" + CStr(CInt(Num_Time / (ED_data - ST_data + 1))))
+        lblAVGRank.Text = ("平均:" + CStr(CInt(Rank_Time / (ED_data - ST_data + 1))))
 
         Table_Time = Nothing
         DB_Time = Nothing

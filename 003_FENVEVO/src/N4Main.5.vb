@@ -263,6 +263,10 @@ Partial Public Class N4Main
 #End Region
 
 #Region "Datagridview"
+    ''' <summary>
+    ''' One bold font for the formatting handlers, which run for every cell on every paint.
+    ''' </summary>
+    Private ReadOnly boldCellFont As New Font(System.Windows.Forms.Control.DefaultFont, FontStyle.Bold)
     '#Region "確率"
     Private Sub DataGridView5_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvResult.CellFormatting
 
@@ -278,7 +282,7 @@ Partial Public Class N4Main
             If e.Value >= 2 Then
                 e.CellStyle.ForeColor = Color.Red
                 e.CellStyle.SelectionForeColor = Color.Red
-                e.CellStyle.Font = New Font(System.Windows.Forms.Control.DefaultFont, FontStyle.Bold)
+                e.CellStyle.Font = boldCellFont
             End If
         End If
 
@@ -287,7 +291,7 @@ Partial Public Class N4Main
             If e.Value >= 1 Then
                 e.CellStyle.ForeColor = Color.Blue
                 e.CellStyle.SelectionForeColor = Color.Blue
-                e.CellStyle.Font = New Font(System.Windows.Forms.Control.DefaultFont, FontStyle.Bold)
+                e.CellStyle.Font = boldCellFont
             End If
         End If
 
@@ -299,7 +303,7 @@ Partial Public Class N4Main
             If e.Value >= step_time Then
                 e.CellStyle.BackColor = Color.Aquamarine
                 e.CellStyle.SelectionBackColor = Color.Aquamarine
-                e.CellStyle.Font = New Font(System.Windows.Forms.Control.DefaultFont, FontStyle.Bold)
+                e.CellStyle.Font = boldCellFont
             End If
 
         End If
@@ -322,7 +326,7 @@ Partial Public Class N4Main
             If e.RowIndex < 5 Then
                 e.CellStyle.BackColor = Color.Aquamarine
                 e.CellStyle.SelectionBackColor = Color.Aquamarine
-                e.CellStyle.Font = New Font(System.Windows.Forms.Control.DefaultFont, FontStyle.Bold)
+                e.CellStyle.Font = boldCellFont
             End If
         End If
     End Sub

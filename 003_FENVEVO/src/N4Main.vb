@@ -125,14 +125,14 @@ Partial Public Class N4Main
         Me.SetStyle(ControlStyles.Opaque, False)
 
         ' Any exception from the fill, not only a missing or damaged file, leads to the same
-        ' message and close.
+        ' message and end.
         Try
             Numbers4TableAdapter.Fill(Numbers4DataSet.numbers4)
         Catch ex As Exception
             MsgBox("Numbers4.MDBが無いか、壊れています", MsgBoxStyle.OkOnly)
-            ' Close does not leave the constructor, so the purchase table load below is still
-            ' attempted and a second message can follow.
-            Close()
+            ' The program cannot run without the file. End stops it at once; a form closed in its
+            ' own constructor would still be shown and fail.
+            End
         End Try
 
         ' Loaded in its own Try so a failure here is reported separately from the draw results
@@ -141,7 +141,7 @@ Partial Public Class N4Main
             KounyuTableAdapter.Fill(Me.N4KounyuDataSet.kounyu)
         Catch ex As Exception
             MsgBox("N4Kounyu.MDBが無いか、壊れています", MsgBoxStyle.OkOnly)
-            Close()
+            End
         End Try
 
     End Sub

@@ -204,7 +204,7 @@ Partial Class N4Analy
         '
         'tbx_kikan
         '
-        Me.tbx_kikan.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Numbers4BindingSource, "TIMES", True))
+        Me.tbx_kikan.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Numbers4BindingSource, "TIMES", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.tbx_kikan.Location = New System.Drawing.Point(92, 8)
         Me.tbx_kikan.Name = "tbx_kikan"
         Me.tbx_kikan.Size = New System.Drawing.Size(54, 19)

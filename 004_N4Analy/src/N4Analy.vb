@@ -907,12 +907,13 @@ Public Class N4Analy
         If e.KeyCode = Keys.Enter Then
             ' Mono's combo box drops its selected item on the Enter character, which the buttons read.
             e.SuppressKeyPress = True
-            ' The list begins at draw 1000, so lower numbers have no item. A typed number n
-            ' selects index n - 1000.
-            If CType(ComboBox2.Text, Integer) < 1000 Then
+            ' The list begins at draw 1000, so lower numbers and text that is not a number have
+            ' no item. A typed number n selects index n - 1000; a number past the latest draw
+            ' selects the latest.
+            If Val(ComboBox2.Text) < 1000 Then
                 MsgBox("１０００回以上の指定をしてください")
             Else
-                ComboBox2.SelectedIndex = CType(ComboBox2.Text, Double) - 1000
+                ComboBox2.SelectedIndex = Math.Min(Val(ComboBox2.Text) - 1000, ComboBox2.Items.Count - 1)
                 Dim ss, se As Short
                 If e.KeyCode = Keys.Enter Then
                     clearvalue()
@@ -926,7 +927,10 @@ Public Class N4Analy
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        tbx_sttimes.Text = ComboBox2.SelectedItem - tbx_kikan.Text + 1
+        ' An emptied period box leaves the start as it was, as its key-up handler does.
+        If tbx_kikan.Text <> "" Then
+            tbx_sttimes.Text = ComboBox2.SelectedItem - tbx_kikan.Text + 1
+        End If
     End Sub
 
     ''' <summary>
