@@ -113,9 +113,7 @@ Public Class Crypt
         '暗号化する
         Dim encData As Byte() = rsa.Encrypt(data, isOAEP)
         '暗号化したデータをBase64で文字列に変換する
-        Dim str2 As String = System.Convert.ToBase64String(encData)
-
-        Return str2
+        Return System.Convert.ToBase64String(encData)
     End Function
 
     Public Shared Function Decrypt(ByVal str As String, ByVal containerName As String) As String
@@ -134,9 +132,7 @@ Public Class Crypt
         '複合化する
         Dim decData As Byte() = rsa.Decrypt(data, isOAEP)
         'バイト配列を文字列に変換する
-        Dim str2 As String = System.Text.Encoding.UTF8.GetString(decData)
-
-        Return str2
+        Return System.Text.Encoding.UTF8.GetString(decData)
     End Function
 
     Public Shared Sub DeleteKeys(ByVal containerName As String)

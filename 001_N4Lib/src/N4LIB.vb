@@ -96,7 +96,7 @@ Public Class N4LIB
 
     'number()の要素を入れ替える
     Public Sub Shuffle_Numbers(ByRef number As Integer())
-        Dim i, a, b As Integer, c As String
+        Dim i, a, b, c As Integer
         Randomize()
         For i = 0 To 50
             a = Int(4 * Rnd(i) + 1) - 1
