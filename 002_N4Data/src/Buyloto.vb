@@ -139,12 +139,12 @@ Public Class Buyloto
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
+    Private Sub btn_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
         ' Close, not Dispose: Mono leaves the owner of a disposed dialog disabled. The caller disposes it.
         Me.Close()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete.Click
+    Private Sub btn_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete.Click
         If Me.KounyuBindingSource.Count <> 0 Then
             Me.KounyuBindingSource.RemoveCurrent()
             Me.Validate()
@@ -156,7 +156,7 @@ Public Class Buyloto
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_update.Click
+    Private Sub btn_update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_update.Click
         Cursor.Current = Cursors.WaitCursor
         Dim Max As Short = DataGridView1.Rows.Count
         Try
@@ -186,7 +186,7 @@ Public Class Buyloto
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_new.Click
+    Private Sub btn_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_new.Click
         Me.KounyuBindingSource.AddNew()
         Me.購入回数TextBox.Focus()
         Me.btn_update.Enabled = True
@@ -249,7 +249,7 @@ Public Class Buyloto
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_check.Click
+    Private Sub btn_check_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_check.Click
         Me.btn_update.Enabled = True
         Search_tousen()
         Kounyu_Money_Culc()

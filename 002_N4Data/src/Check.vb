@@ -81,7 +81,7 @@ over:
         input_num(9, num_waku)
     End Sub
 
-    Private Sub Btn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn0.Click
+    Private Sub Btn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn0.Click
         input_num(0, num_waku)
     End Sub
 

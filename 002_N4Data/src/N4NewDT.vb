@@ -1,5 +1,5 @@
 Public Class N4NewDT
-    Private Sub NewDT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub N4NewDT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '☆はじめに読込■■■■■■■■■■■■■■■■■
         Me.ClientSize = New System.Drawing.Size(800, 400)
         Me.Location = New Point(0, 0)
@@ -63,7 +63,7 @@ Public Class N4NewDT
     End Function
 
     '当選番号入力から各桁と合計を分離
-    Private Sub Num5TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Numbertxtbox.TextChanged
+    Private Sub Numbertxtbox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Numbertxtbox.TextChanged
         Dim DgtIn(4) As Integer
         ' Digits are cut from the typed text, so "1234" gives 1, 2, 3, 4, a sum of 10 and an
         ' odd/even split of 2:2.
