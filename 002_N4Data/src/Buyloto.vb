@@ -117,8 +117,7 @@ Public Class Buyloto
 
                     If Not count_flag Then
                         count_flag = True
-                        Dim num As Integer = kounyu_Row.購入回数
-                        MsgBox(num.ToString & " 回の抽選結果が見つかりません" & vbCrLf & "抽選結果のデータを更新してください")
+                        MsgBox(kounyu_Row.購入回数.ToString & " 回の抽選結果が見つかりません" & vbCrLf & "抽選結果のデータを更新してください")
                     End If
                 End Try
 
@@ -305,7 +304,6 @@ Public Class Buyloto
     End Sub
     Public Function Check_Tousen(ByVal Number As String, ByVal ST_Times As Short, ByVal ED_Times As Short, ByVal Flag As Boolean, ByRef result As String) As Short
 
-        Dim N4LIB As New N4_Lib.N4LIB()
         Dim tousen_row As numbers4DataSet.numbers4Row
         Dim tousuu As Short = 0
         Dim result_count(1) As Short
@@ -370,7 +368,7 @@ Public Class Buyloto
 
         ' Packs both counts into one number: straight hits in the hundreds, box hits in the units.
         ' For example, 2 straight and 3 box give 203.
-        tousuu = result_count(0) * 100 + Str(result_count(1))
+        tousuu = result_count(0) * 100 + result_count(1)
 
         Result_list = Nothing
 
@@ -380,9 +378,7 @@ Public Class Buyloto
 
     Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
 
-        Dim LastRow As Short = e.RowIndex
-
-        If Not IsDBNull(DataGridView1(5, LastRow).Value) Then
+        If Not IsDBNull(DataGridView1(5, e.RowIndex).Value) Then
             If e.ColumnIndex = DataGridView1.Columns("Column6").Index AndAlso Not IsDBNull(e.Value) = True Then
                 If e.Value = "ストレート" Then
                     e.CellStyle.BackColor = Color.Red

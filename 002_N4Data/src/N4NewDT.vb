@@ -64,7 +64,6 @@ Public Class N4NewDT
 
     '当選番号入力から各桁と合計を分離
     Private Sub Numbertxtbox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Numbertxtbox.TextChanged
-        Dim DgtIn(4) As Integer
         ' Digits are cut from the typed text, so "1234" gives 1, 2, 3, 4, a sum of 10 and an
         ' odd/even split of 2:2.
         Num1TextBox.Text = Strings.Left(Numbertxtbox.Text, 1)
