@@ -1,5 +1,4 @@
 Imports System.Math
-Imports N4_Analy.A4
 
 Partial Public Class N4Main
     Inherits System.Windows.Forms.Form
