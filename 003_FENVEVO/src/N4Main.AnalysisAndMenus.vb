@@ -524,7 +524,7 @@ Partial Public Class N4Main
         dgvRank.ClearSelection()
         Start_Yosou()
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_touchack.Click
+    Private Sub btn_touchack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_touchack.Click
         Start_Tousen_check()
     End Sub
 
@@ -588,7 +588,7 @@ Partial Public Class N4Main
 
     End Sub
 
-    Private Sub バージョン情報ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmVersionInfo.Click
+    Private Sub tsmVersionInfo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmVersionInfo.Click
         Version.timeRemain = RemainDays
         ' License details are passed only outside the probation period.
         If flagProbation = False Then

@@ -6,7 +6,7 @@ Partial Public Class N4Main
     Friend WithEvents ToolStripLabel5 As System.Windows.Forms.ToolStripLabel
 
 #Region "検索関連"
-    Private Sub ToolStripTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchStep.KeyDown
+    Private Sub tstbxSearchStep_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchStep.KeyDown
         'サーチ実行
         If e.KeyCode = Keys.Enter Then
             Search_start()
@@ -14,13 +14,13 @@ Partial Public Class N4Main
 
     End Sub
 
-    Private Sub ToolStripTextBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchEnd.KeyDown
+    Private Sub tstbxSearchEnd_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchEnd.KeyDown
         'サーチ実行
         If e.KeyCode = Keys.Enter Then
             Search_start()
         End If
     End Sub
-    Private Sub ToolStripTextBox3_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchEnd.KeyUp
+    Private Sub tstbxSearchEnd_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchEnd.KeyUp
         Dim timesCount As Short = Numbers4DataSet.numbers4.Count
         '入力値のチェック
         If N4LIB.Check_Num(Me.tstbxSearchEnd.Text) = False Then
@@ -84,7 +84,7 @@ Partial Public Class N4Main
     ''' This runs on every key release, so each partial value is checked and non-numeric text is
     ''' ignored.
     ''' </summary>
-    Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchStep.KeyUp
+    Private Sub tstbxSearchStep_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstbxSearchStep.KeyUp
         '入力値のチェック
         If N4LIB.Check_Num(Me.tstbxSearchStep.Text) = False Then
             Exit Sub
@@ -115,7 +115,7 @@ Partial Public Class N4Main
             If Me.tstbxSearchEnd.Text - (2 * Me.tstbxSearchStep.Text) < 0 Then
                 Me.tstbxSearchEnd.Text = CShort(Me.tstbxSearchStep.Text) + CShort(Me.ToolStripTextBox2.Text)
                 ' An end moved past the last stored draw is kept at it, as a typed end is.
-                If CShort(Me.tstbxSearchEnd.Text) > Numbers4DataSet.numbers4.Count Then ToolStripTextBox3_KeyUp(Nothing, Nothing)
+                If CShort(Me.tstbxSearchEnd.Text) > Numbers4DataSet.numbers4.Count Then tstbxSearchEnd_KeyUp(Nothing, Nothing)
             End If
         Else
 
@@ -268,7 +268,7 @@ Partial Public Class N4Main
     ''' </summary>
     Private ReadOnly boldCellFont As New Font(System.Windows.Forms.Control.DefaultFont, FontStyle.Bold)
     '#Region "確率"
-    Private Sub DataGridView5_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvResult.CellFormatting
+    Private Sub dgvResult_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvResult.CellFormatting
 
         If e.ColumnIndex = dgvResult.Columns(0).Index AndAlso e.Value IsNot Nothing Then
             e.CellStyle.BackColor = Color.Azure
@@ -296,7 +296,7 @@ Partial Public Class N4Main
         End If
 
     End Sub
-    Private Sub datagridview13_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvRank.CellFormatting
+    Private Sub dgvRank_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvRank.CellFormatting
         ' The step box is read on every formatting call, also while it is empty or partly typed.
         Dim step_time As Short = Val(Me.tstbxSearchStep.Text)
         If e.ColumnIndex = dgvRank.Columns(2).Index AndAlso e.Value IsNot Nothing Then
@@ -308,7 +308,7 @@ Partial Public Class N4Main
 
         End If
     End Sub
-    Private Sub DataGridView8_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvAnaly.CellFormatting
+    Private Sub dgvAnaly_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvAnaly.CellFormatting
         If e.ColumnIndex = dgvAnaly.Columns(0).Index AndAlso e.Value IsNot Nothing Then
             e.CellStyle.BackColor = Color.Azure
             e.CellStyle.SelectionBackColor = Color.LightGreen
@@ -414,31 +414,31 @@ Partial Public Class N4Main
     ''' Focusing on hover lets the mouse wheel scroll the grid under the pointer, since Windows
     ''' Forms sends wheel input to the focused control.
     ''' </summary>
-    Private Sub DataGridView5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvResult.MouseHover
+    Private Sub dgvResult_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvResult.MouseHover
         Me.dgvResult.Focus()
     End Sub
 
-    Private Sub DataGridView6_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvForecast.MouseHover
+    Private Sub dgvForecast_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvForecast.MouseHover
         Me.dgvForecast.Focus()
     End Sub
 
-    Private Sub DataGridView8_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvAnaly.MouseHover
+    Private Sub dgvAnaly_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvAnaly.MouseHover
         Me.dgvAnaly.Focus()
     End Sub
 
-    Private Sub DataGridView9_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRankFrq.MouseHover
+    Private Sub dgvRankFrq_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRankFrq.MouseHover
         Me.dgvRankFrq.Focus()
     End Sub
 
-    Private Sub DataGridView11_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvGroupPair.MouseHover
+    Private Sub dgvGroupPair_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvGroupPair.MouseHover
         Me.dgvGroupPair.Focus()
     End Sub
 
-    Private Sub DataGridView12_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRankPair.MouseHover
+    Private Sub dgvRankPair_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRankPair.MouseHover
         Me.dgvRankPair.Focus()
     End Sub
 
-    Private Sub datagridview13_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvRank.MouseHover
+    Private Sub dgvRank_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvRank.MouseHover
         Me.dgvRank.Focus()
 
     End Sub

@@ -4,7 +4,7 @@ Imports N4_Data.Numbers4DataSet
 Partial Public Class N4Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub Analy4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub N4Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim R As Rectangle
         Dim regform As New N4Regist
         NetBIOSName = System.Environment.MachineName

@@ -447,7 +447,7 @@ Partial Public Class N4Main
 
     End Sub
 
-    Private Sub DataGridView6_CellMouseClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvForecast.CellMouseClick
+    Private Sub dgvForecast_CellMouseClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvForecast.CellMouseClick
 
         Dim Row As Short
         Dim Total As Short
@@ -487,7 +487,7 @@ Partial Public Class N4Main
 
     End Sub
 
-    Private Sub DataGridView5_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgvResult.SelectionChanged
+    Private Sub dgvResult_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgvResult.SelectionChanged
 
 
         Dim Row As N4_Data.numbers4DataSet.numbers4Row
