@@ -32,7 +32,7 @@ Partial Public Class N4Main
 
         Next_Num = New Short(9, 4) {}
         Dim List(15) As Object
-        Group_Pear_Order = New Short(9, 9) {}
+        Group_Pair_Order = New Short(9, 9) {}
 
         ' Each draw n is scored only from the Step draws just before it (n - Step to n - 1).
         ' FindByTIMES must find every draw number from ST_data - Step through ED_data.
@@ -164,7 +164,7 @@ Partial Public Class N4Main
             End If
             List(3) = Pre_Poi.ToString + "  (" + k.ToString + ")" '前々回の未該当数字数
 
-            ' Ranks are 1..10; minus 1 gives the 0..9 index used by Sum_Rank and Num_Greeth.
+            ' Ranks are 1..10; minus 1 gives the 0..9 index used by Sum_Rank and Rank_Letters.
             Sum_Rank(Weight(myItem1.NUM1, 0) - 1) += 1
             Sum_Rank(Weight(myItem1.NUM2, 0) - 1) += 1
             Sum_Rank(Weight(myItem1.NUM3, 0) - 1) += 1
@@ -187,14 +187,14 @@ Partial Public Class N4Main
             For j = 0 To 2
                 For k = j + 1 To 3
                     If Ranking(j) <= Ranking(k) Then
-                        Group_Pear_Order(Ranking(j), Ranking(k)) += 1
+                        Group_Pair_Order(Ranking(j), Ranking(k)) += 1
                     Else
-                        Group_Pear_Order(Ranking(k), Ranking(j)) += 1
+                        Group_Pair_Order(Ranking(k), Ranking(j)) += 1
                     End If
                 Next k
             Next j
 
-            List(4) = Num_Greeth(Weight(myItem1.NUM1, 0) - 1) + Num_Greeth(Weight(myItem1.NUM2, 0) - 1) + Num_Greeth(Weight(myItem1.NUM3, 0) - 1) + Num_Greeth(Weight(myItem1.NUM4, 0) - 1) + " (" + (Weight(myItem1.NUM1, 0) + Weight(myItem1.NUM2, 0) + Weight(myItem1.NUM3, 0) + Weight(myItem1.NUM4, 0)).ToString + ")"
+            List(4) = Rank_Letters(Weight(myItem1.NUM1, 0) - 1) + Rank_Letters(Weight(myItem1.NUM2, 0) - 1) + Rank_Letters(Weight(myItem1.NUM3, 0) - 1) + Rank_Letters(Weight(myItem1.NUM4, 0) - 1) + " (" + (Weight(myItem1.NUM1, 0) + Weight(myItem1.NUM2, 0) + Weight(myItem1.NUM3, 0) + Weight(myItem1.NUM4, 0)).ToString + ")"
             Rank_Time += (Weight(myItem1.NUM1, 0) + Weight(myItem1.NUM2, 0) + Weight(myItem1.NUM3, 0) + Weight(myItem1.NUM4, 0))
 
             ' Rank r marks column r + 4 (columns 5..14). A digit drawn twice hits the same column
@@ -250,7 +250,7 @@ Partial Public Class N4Main
         ' Copies each (i, k) count to (k, i) so either index order reads the same total.
         For i = 0 To 9
             For k = i To 9
-                Group_Pear_Order(k, i) = Group_Pear_Order(i, k)
+                Group_Pair_Order(k, i) = Group_Pair_Order(i, k)
             Next k
         Next i
 
@@ -260,7 +260,7 @@ Partial Public Class N4Main
         ' list is cut before the grids below.
         ReDim List(2)
         For kk = 0 To 9
-            List(0) = Num_Greeth(kk)
+            List(0) = Rank_Letters(kk)
             List(1) = Sum_Rank(kk)
 
             dgvRankFrq.Rows.Add(List)
@@ -288,9 +288,9 @@ Partial Public Class N4Main
         ReDim List(1)
         For i = 0 To 9
             For j = i To 9
-                If Group_Pear_Order(i, j) <> 0 Then
-                    List(0) = (Num_Greeth(i) + Num_Greeth(j))
-                    List(1) = Group_Pear_Order(i, j)
+                If Group_Pair_Order(i, j) <> 0 Then
+                    List(0) = (Rank_Letters(i) + Rank_Letters(j))
+                    List(1) = Group_Pair_Order(i, j)
                     dgvRankPair.Rows.Add(List)
                 End If
             Next j
@@ -319,7 +319,7 @@ Partial Public Class N4Main
         Next
         For Sum_lines = 0 To 9
             For Tempnum = 0 To 9
-                If (dgvRankFrq(0, Sum_lines).Value = Num_Greeth(Tempnum)) Then Exit For
+                If (dgvRankFrq(0, Sum_lines).Value = Rank_Letters(Tempnum)) Then Exit For
             Next
 
             ' Tempnum is the rank whose label matches this row. dgvRank maps that rank to the

@@ -155,12 +155,12 @@ Partial Public Class N4Main
             ' The first two characters of the pair are its two digits. Each matching rank row is
             ' selected and its digit highlighted in the forecasts, so a pair such as 33 selects
             ' only one row.
-            If CStr(Me.dgvRankPair.Item(0, index).Value).Substring(0, 1) = Num_Greeth(i) Then
+            If CStr(Me.dgvRankPair.Item(0, index).Value).Substring(0, 1) = Rank_Letters(i) Then
                 Me.dgvRank.Rows(i).Selected = True
                 'ここで予想している数字の変色
                 changeColorForecastNumber(CInt(Me.dgvRank.Item(0, i).Value))
             End If
-            If CStr(Me.dgvRankPair.Item(0, index).Value).Substring(1, 1) = Num_Greeth(i) Then
+            If CStr(Me.dgvRankPair.Item(0, index).Value).Substring(1, 1) = Rank_Letters(i) Then
                 Me.dgvRank.Rows(i).Selected = True
                 changeColorForecastNumber(CInt(Me.dgvRank.Item(0, i).Value))
             End If
@@ -240,7 +240,7 @@ Partial Public Class N4Main
         For i As Integer = 0 To 9
             ' ClearSelection runs inside the loop, so only the last matching rank row stays
             ' selected.
-            If dgvRankFrq.Item(0, index).Value = Num_Greeth(i) Then
+            If dgvRankFrq.Item(0, index).Value = Rank_Letters(i) Then
                 Me.dgvRank.ClearSelection()
                 Me.dgvRank.Rows(i).Selected = True
                 changeColorForecastNumber(CInt(Me.dgvRank.Item(0, i).Value))

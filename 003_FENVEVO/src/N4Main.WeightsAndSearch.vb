@@ -8,7 +8,7 @@ Partial Public Class N4Main
     Private End_CountB As Short
     Private Num(,,) As Short
     Private Atari_sum() As Short
-    Private Group_Pear_Order(,) As Short
+    Private Group_Pair_Order(,) As Short
 
     Private Pre_Rank() As Short
     Private PrePre_Rank() As Short
@@ -104,9 +104,9 @@ Partial Public Class N4Main
                 If Search_Number = -1 Then
                     Weight_ganb(i) = wt * Atari_frq(i) + Group_order(i) + Atari_sum(i)
                 Else
-                    ' Weight(., 0) is used as a 1-based index into Group_Pear_Order, so it must be
+                    ' Weight(., 0) is used as a 1-based index into Group_Pair_Order, so it must be
                     ' at least 1 for every digit.
-                    Weight_ganb(i) = wt * Atari_frq(i) + Group_order(i) + Atari_sum(i) + Group_Pear_Order(Weight(Search_Number, 0) - 1, Weight(i, 0) - 1)
+                    Weight_ganb(i) = wt * Atari_frq(i) + Group_order(i) + Atari_sum(i) + Group_Pair_Order(Weight(Search_Number, 0) - 1, Weight(i, 0) - 1)
                 End If
 
             End If

@@ -24,7 +24,7 @@ Partial Public Class N4Main
     ''' Ten labels, indices 0 to 9, matching the ten entries of Group_A, Group_B and the first
     ''' dimension of Weight.
     ''' </summary>
-    Dim Num_Greeth() As String = {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J"}
+    Dim Rank_Letters() As String = {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J"}
     ''' <summary>
     ''' VB upper bounds are inclusive, so each board holds 101 entries, indices 0 to 100.
     ''' </summary>
