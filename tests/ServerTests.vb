@@ -74,7 +74,7 @@ Public Class ServerTests
                 Using boxes As New MessageBoxes(), main As New N4Main()
                     main.Show()
                     Assert.Equal("登録ユーザ : 山田" & vbCrLf & "ライセンスキー : KEY-1", MainTests.VersionText(main))
-                    WhenShown(Of RegistTrasnfer)(Sub(f) f.OK_Button.PerformClick())
+                    WhenShown(Of RegistTransfer)(Sub(f) f.OK_Button.PerformClick())
                     main.tsmLisenceTransfer.PerformClick()
                     Assert.True(main.Visible)
                 End Using

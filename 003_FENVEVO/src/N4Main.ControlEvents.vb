@@ -532,7 +532,7 @@ Partial Public Class N4Main
     End Sub
     Private Sub ライセンストランスファーToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmLisenceTransfer.Click
         Dim Regist As New N4Regist
-        Dim transfer As New RegistTrasnfer
+        Dim transfer As New RegistTransfer
         ' Regist is never shown; only the result of its LisenceTransfer is used. A failed transfer
         ' gives no message.
         If transfer.ShowDialog = DialogResult.OK Then

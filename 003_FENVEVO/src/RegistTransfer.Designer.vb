@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class RegistTrasnfer
+Partial Class RegistTransfer
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -32,7 +32,7 @@ Partial Class RegistTrasnfer
         Me.Cancel_Button.Size = New System.Drawing.Size(80, 26)
         Me.Cancel_Button.Text = "キャンセル"
         '
-        'RegistTrasnfer
+        'RegistTransfer
         '
         Me.AcceptButton = Me.OK_Button
         Me.CancelButton = Me.Cancel_Button
@@ -43,7 +43,7 @@ Partial Class RegistTrasnfer
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "RegistTrasnfer"
+        Me.Name = "RegistTransfer"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "ライセンス　トランスファー"
         Me.ResumeLayout(False)

@@ -1,5 +1,5 @@
 ''' <summary>
 ''' ライセンス移行の確認。OK か Cancel を返す。
 ''' </summary>
-Public Class RegistTrasnfer
+Public Class RegistTransfer
 End Class
