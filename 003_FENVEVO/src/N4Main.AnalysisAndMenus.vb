@@ -46,7 +46,6 @@ Partial Public Class N4Main
             ReDim Sum_Weight(9)
             ReDim List(15)
             ReDim Detect(39)
-            Dim Detect_int As Short
 
             For i = n - CDbl(tstbxSearchStep.Text) To n - 1
 
@@ -73,16 +72,12 @@ Partial Public Class N4Main
             Next
 
             For K1 As Short = 0 To 9
-                Detect_int = K1
                 ' A digit not seen at that position keeps Detect = 0, so its gap is n itself and
                 ' its stored digit stays 0.
-                Table_Time(0, K1, 2) = n - Detect(Detect_int)
-                Detect_int = K1 + 10
-                Table_Time(1, K1, 2) = n - Detect(Detect_int)
-                Detect_int = K1 + 20
-                Table_Time(2, K1, 2) = n - Detect(Detect_int)
-                Detect_int = K1 + 30
-                Table_Time(3, K1, 2) = n - Detect(Detect_int)
+                Table_Time(0, K1, 2) = n - Detect(K1)
+                Table_Time(1, K1, 2) = n - Detect(K1 + 10)
+                Table_Time(2, K1, 2) = n - Detect(K1 + 20)
+                Table_Time(3, K1, 2) = n - Detect(K1 + 30)
 
                 ' Sum_Weight is the digit's count over all four positions. DB_Time counts the
                 ' positions where it appeared within the last 10 draws.
@@ -463,15 +458,15 @@ Partial Public Class N4Main
                 If St_Num(Temp_Num) = 0 Then
                     result += "該当なし" + vbNewLine
                 Else
-                    result += Str((St_Num(Temp_Num))) + "回" + vbNewLine + vbNewLine
+                    result += Str(St_Num(Temp_Num)) + "回" + vbNewLine + vbNewLine
                 End If
                 For Val_Box = 0 To St_Num(Temp_Num) - 1
                     ' A break follows each entry whose index is a nonzero multiple of 5, so the
                     ' first line holds six numbers and later lines hold five.
                     If Val_Box Mod 5 = 0 And Val_Box <> 0 Then
-                        result += Str((Output_Data(Temp_Num, Val_Box))) + vbNewLine
+                        result += Str(Output_Data(Temp_Num, Val_Box)) + vbNewLine
                     Else
-                        result += Str((Output_Data(Temp_Num, Val_Box))) + vbTab
+                        result += Str(Output_Data(Temp_Num, Val_Box)) + vbTab
                     End If
                 Next Val_Box
                 result += vbNewLine + vbNewLine
@@ -479,7 +474,7 @@ Partial Public Class N4Main
         End If
 
         ' Packs both counts into one number. For example, 2 straight and 3 box wins give 203.
-        Check_Tousen = St_Num(0) * 100 + Str(St_Num(1))
+        Check_Tousen = St_Num(0) * 100 + St_Num(1)
         Output_Data = Nothing
     End Function
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
@@ -574,16 +569,14 @@ Partial Public Class N4Main
     End Sub
     Private Sub ヘルプToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ヘルプToolStripMenuItem.Click
 
-        Dim p As New System.Diagnostics.Process()
-        p = System.Diagnostics.Process.Start("iexplore.exe", "  http://soft.example/soft/FENVEVO_help.html")
+        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("iexplore.exe", "  http://soft.example/soft/FENVEVO_help.html")
 
         ' Blocks the form until the browser process is idle.
         p.WaitForInputIdle()
     End Sub
     Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles バージョン情報ToolStripMenuItem.Click
 
-        Dim p As New System.Diagnostics.Process()
-        p = System.Diagnostics.Process.Start("iexplore.exe", "http://soft.example/")
+        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("iexplore.exe", "http://soft.example/")
         p.WaitForInputIdle()
 
     End Sub

@@ -5,7 +5,6 @@ Partial Public Class N4Main
     Inherits System.Windows.Forms.Form
 
     Private Sub N4Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim R As Rectangle
         Dim regform As New N4Regist
         NetBIOSName = System.Environment.MachineName
 
@@ -106,7 +105,6 @@ Partial Public Class N4Main
         Me.Left = (Screen.PrimaryScreen.WorkingArea.Width - Me.Width) / 2
         Me.Text = Me.Text & getVersion()
 
-        Dim tips As New ToolTip                         'ヘルプ用ツールチップ変数宣言
         Load_Setting()
         If My.Settings.Setting12 Then
             If N4Download_Lottery.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -115,9 +113,7 @@ Partial Public Class N4Main
                 Numbers4TableAdapter.Fill(Numbers4DataSet.numbers4) ' so the first search sees the new draws, as the menu's download does
             End If
         End If
-        R.Width = 1194
-        R.Height = 800
-        Me.Size = New Size(R.Width, R.Height)
+        Me.Size = New Size(1194, 800)
         Pre_Process()                                   '初期処理実行
         Me.dgvRank.ClearSelection()                     'すべての行の選択表示解除  
         Me.dgvGroupPair.DefaultCellStyle.SelectionForeColor = Me.dgvGroupPair.DefaultCellStyle.ForeColor
@@ -321,7 +317,6 @@ Partial Public Class N4Main
         Dim search_begin As Short
         Dim S_Num As String = ""
         Dim parame(11) As Object
-        Dim A_Flag As New Boolean
         Dim Forecast_Yosou(9) As Short
         Dim vc_Char As String = ("ABCDEFGHIJ")
         Dim AddFlag As Boolean
@@ -594,15 +589,13 @@ Partial Public Class N4Main
         Dim temp_A_Flag As String = ""
         Dim crt_num As Short
         Dim count_grp As Short
-        Dim A_Ginou As Short
 
         count_grp = ListBox1.SelectedIndices.Count
-        crt_num = CType(Int(Rnd() * count_grp) + 1, Short)
+        crt_num = Int(Rnd() * count_grp) + 1
         ' Only the first character of the chosen index is kept, so index 3 gives A = 3 and index
         ' 12 gives A = 1. At least one ListBox1 item must be selected, or SelectedIndices(-1)
         ' throws.
-        A_Ginou = Strings.Left(CStr(ListBox1.SelectedIndices(crt_num - 1)), 1)
-        A = CType(A_Ginou, Short)
+        A = Strings.Left(CStr(ListBox1.SelectedIndices(crt_num - 1)), 1)
         B = Check_essential_number()            '必然数字Ａクラス取得
         group = A                                       'ランク選択A～J
         i = 0
@@ -629,7 +622,7 @@ Partial Public Class N4Main
             Else
                 ' Int(Rnd() * End_CountA) yields 0 to End_CountA - 1, so End_CountA must be the
                 ' number of filled entries.
-                temp_ary(i) = Atari_Board_A(CType(Int(Rnd() * End_CountA), Integer))
+                temp_ary(i) = Atari_Board_A(Int(Rnd() * End_CountA))
             End If
             i = i + 1
         Loop
@@ -639,7 +632,7 @@ Partial Public Class N4Main
                 temp_ary(i) = B
                 temp_A_Flag = ""
             Else
-                temp_ary(i) = Atari_Board_B(CType(Int(Rnd() * End_CountB), Integer))
+                temp_ary(i) = Atari_Board_B(Int(Rnd() * End_CountB))
             End If
             i = i + 1
         Loop

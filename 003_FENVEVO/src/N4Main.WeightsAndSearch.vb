@@ -258,7 +258,6 @@ Partial Public Class N4Main
         Dim Row As N4_Data.numbers4DataSet.numbers4Row
         Dim i, j, k As Short
         Dim nt() As Short
-        Dim s(2) As Object
         ' ReDim zeroes the counts, so repeated searches do not accumulate.
         ReDim Num(3, 9, 2)
         ReDim Atari_board(9)
@@ -308,9 +307,6 @@ Partial Public Class N4Main
                 k = k + 1
             Next
 
-            s(0) = Num(0, i, 0)
-            s(1) = Num(0, i, 1)
-            s(2) = Num(0, i, 2)
             Atari_frq(i) = Atari_frq(i) + Num(0, i, 1)
             ' Atari_board counts the positions, 0 to 4, where the digit appeared within the last
             ' 10 draws. Atari_frq sums its hits over all four positions.
@@ -318,25 +314,16 @@ Partial Public Class N4Main
                 Atari_board(Num(0, i, 0)) = Atari_board(Num(0, i, 0)) + 1
             End If
 
-            s(0) = Num(1, i, 0)
-            s(1) = Num(1, i, 1)
-            s(2) = Num(1, i, 2)
             Atari_frq(i) = Atari_frq(i) + Num(1, i, 1)
             If Num(1, i, 2) <= 10 Then
                 Atari_board(Num(1, i, 0)) = Atari_board(Num(1, i, 0)) + 1
             End If
 
-            s(0) = Num(2, i, 0)
-            s(1) = Num(2, i, 1)
-            s(2) = Num(2, i, 2)
             Atari_frq(i) = Atari_frq(i) + Num(2, i, 1)
             If Num(2, i, 2) <= 10 Then
                 Atari_board(Num(2, i, 0)) = Atari_board(Num(2, i, 0)) + 1
             End If
 
-            s(0) = Num(3, i, 0)
-            s(1) = Num(3, i, 1)
-            s(2) = Num(3, i, 2)
             Atari_frq(i) = Atari_frq(i) + Num(3, i, 1)
             If Num(3, i, 2) <= 10 Then
                 Atari_board(Num(3, i, 0)) = Atari_board(Num(3, i, 0)) + 1
@@ -538,8 +525,6 @@ Partial Public Class N4Main
 
         Dim rt As Integer
         Dim num As Integer
-        Dim Ns As String = "ABCDEFGHIJ"
-
         Dim Ns2 As String = "０１２３４５６７８９"
 
         Dim r As RadioButton
