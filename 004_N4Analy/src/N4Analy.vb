@@ -14,7 +14,7 @@ Public Class N4Analy
     '
     Private N4LIB As New N4_Lib.N4LIB
 
-    Private Sub Analy1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub N4Analy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The wait cursor covers the full table load, which reads every draw.
         Cursor.Current = Cursors.WaitCursor
         Me.Numbers4TableAdapter.Fill(Me.Numbers4DataSet.numbers4)
@@ -59,7 +59,7 @@ Public Class N4Analy
     ''' Focus is set here rather than in Load, because a control cannot take focus before the form
     ''' is visible.
     ''' </summary>
-    Private Sub N4Analy1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub N4Analy_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         'コンボボックスのフォーカスを設定する
         ComboBox2.Focus()
     End Sub
@@ -606,8 +606,7 @@ Public Class N4Analy
         DataGridView11.Sort(Me.DataGridViewTextBoxColumn9, System.ComponentModel.ListSortDirection.Descending)
     End Sub
     ''' <summary>
-    ''' Only Dosuu_sum is added to in the code shown, but every total is reset here before each new
-    ''' run.
+    ''' Only Dosuu_sum is added to, but every total is reset here before each new run.
     ''' </summary>
     Private Sub clearvalue()
         Dosuu_souwa = 0
